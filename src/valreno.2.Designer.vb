@@ -1,0 +1,55 @@
+Partial Class valreno
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents 最高在所有窗口上面ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menu_window_placement As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents 最大化ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 最小化ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 正常ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menu_window_hide As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents 隐藏ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 显示ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menu_window_close As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents 浏览文件ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 关闭窗口ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 结束进程ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 一键隐藏ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lvsvr As System.Windows.Forms.ListView
+    Friend WithEvents Ts_servers As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripLabel4 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripLabel5 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents menu_servers As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents lvwin As System.Windows.Forms.ListView
+    Friend WithEvents ToolStripButton14 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents menu_servers_servers As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents 系统服务ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 设备驱动ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menu_servers_todo As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents 暂停ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 恢复ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 停止ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 启动ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripButton36 As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents menu_servers_set As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents 手动ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 禁用ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 自动ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 系统ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripLabel6 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents menu_servers_forwell As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents 单机无网络连接ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menu_show As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents 显示ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 置顶ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 状态ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 操作ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem45 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 显示ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem46 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem47 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem49 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem50 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 显示启动项ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,51 @@
+Partial Class valreno
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents 高于ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 高于标准ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 标准ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 底于标准ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 底ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripLabel3 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents menu_servers_by As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents 此服务依赖的服务ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 依赖此服务的服务ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripButton19 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ToolStripButton20 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ToolStripButton21 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ToolStripButton29 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ToolStripButton27 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ToolStripMenuItem60 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem61 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem62 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem63 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem64 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem65 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem66 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem67 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem68 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem69 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem70 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem71 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem72 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem73 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem74 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem75 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem76 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem77 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem78 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem79 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem80 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem81 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem82 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem83 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 查看ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSplitButton4 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ToolStripMenuItem84 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem85 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 线程ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 模块ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem86 As System.Windows.Forms.ToolStripSeparator
+End Class
