@@ -15,7 +15,7 @@ Partial Public Class valreno
     ''' lets the menu be switched before the page appears. Any failure is swallowed, so a tab change
     ''' is never blocked.
     ''' </summary>
-    Private Sub TabControl1_Selecting(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TabControlCancelEventArgs)
+    Private Sub TabControl1_Selecting(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TabControlCancelEventArgs) Handles TabControl1.Selecting
         Try
             menu_hide(e.TabPageIndex)
         Catch ex As Exception

@@ -302,7 +302,7 @@ Partial Public Class valreno
         End Try
     End Sub
 
-    Private Sub ToolStripSplitButton2_ButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripSplitButton2_ButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripSplitButton2.ButtonClick
 
         Try
             lv_autorun.Items.Clear()
@@ -319,7 +319,7 @@ Partial Public Class valreno
 
     End Sub
 
-    Private Sub ToolStripButton10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton10.Click
 
         Dim valreno_pro As New clProject
         Try
@@ -358,7 +358,7 @@ Partial Public Class valreno
 
     End Sub
 
-    Private Sub ToolStripButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton8.Click
 
         Dim valreno_pro As New clProject
 
@@ -370,7 +370,7 @@ Partial Public Class valreno
 
     End Sub
 
-    Private Sub ToolStripButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton9.Click
         Dim valreno_pro As New clProject
         Dim strHxkey As String
         Dim t_reg As New clProject.type_reg
@@ -386,7 +386,7 @@ Partial Public Class valreno
         End Try
     End Sub
 
-    Private Sub ToolStripButton11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton11.Click
         Dim valreno_pro As New clProject
         Try
             OFD.Filter = "*.reg|*.reg"
@@ -445,7 +445,7 @@ Partial Public Class valreno
         End Try
     End Sub
 
-    Private Sub lv_autorun_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs)
+    Private Sub lv_autorun_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs) Handles lv_autorun.ItemCheck
 
 
         Try

@@ -582,7 +582,7 @@ Partial Public Class valreno
 
     End Sub
 
-    Private Sub 保持在最前端FToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 保持在最前端FToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 保持在最前端FToolStripMenuItem.Click
         Try
             If Me.TopMost Then
                 Me.TopMost = False

@@ -105,7 +105,7 @@ Partial Public Class valreno
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem9.Click
         Dim lvs As New clShutdown
         Try
             lvs.simshutdown(clShutdown.EnumExitwindowsFlags.EWX_POWEROFF)
@@ -114,7 +114,7 @@ Partial Public Class valreno
 
     End Sub
 
-    Private Sub ToolStripMenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem10.Click
         Dim lvs As New clShutdown
         Try
             lvs.simshutdown(clShutdown.EnumExitwindowsFlags.EWX_REBOOT)
@@ -124,7 +124,7 @@ Partial Public Class valreno
 
     End Sub
 
-    Private Sub ToolStripMenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem11.Click
         Dim lvs As New clShutdown
         Try
             lvs.simshutdown(clShutdown.EnumExitwindowsFlags.EWX_FORCE)
@@ -134,7 +134,7 @@ Partial Public Class valreno
 
     End Sub
 
-    Private Sub ToolStripMenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem12.Click
         Dim lvs As New clShutdown
 
         Try
@@ -144,7 +144,7 @@ Partial Public Class valreno
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem13.Click
         Dim lvs As New clShutdown
 
         Try
@@ -154,7 +154,7 @@ Partial Public Class valreno
         End Try
     End Sub
 
-    Private Sub 定时关机TToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 定时关机TToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 定时关机TToolStripMenuItem.Click
         Dim I As Integer
         Try
             ' The value is a delay in seconds for shutdown -s -t, e.g. 1800 shuts down after half
@@ -207,7 +207,7 @@ Partial Public Class valreno
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
         Dim sPath As String
         Try
             OFD.Filter = "*.exe|*.exe"
@@ -220,7 +220,7 @@ Partial Public Class valreno
         End Try
     End Sub
 
-    Private Sub 资源管理器EToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 资源管理器EToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 资源管理器EToolStripMenuItem.Click
         Try
             Shell("explorer.exe", AppWinStyle.MaximizedFocus)
         Catch ex As Exception
@@ -246,7 +246,7 @@ Partial Public Class valreno
     ''' End stops the process at once, so FormClosing does not run and the tray icon is not disposed
     ''' there.
     ''' </summary>
-    Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem5.Click
         End
 
     End Sub
@@ -302,7 +302,7 @@ Partial Public Class valreno
         ' Disposing the tray icon removes it from the notification area when the form closes.
         form_notify.Dispose()
     End Sub
-    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
         System.Diagnostics.Process.Start("www.vendor-site.example")
 
     End Sub
