@@ -22,12 +22,12 @@ Namespace Global.ExeNeaverRun.ClassLibrary
                 sb.AppendLine("<html>")
                 sb.AppendLine("<head>")
                 sb.AppendLine("<meta http-equiv=""Content-Type"" content=""text/html; charset=" & en.WebName & """>")
-                sb.AppendLine("<title>" & Net.WebUtility.HtmlEncode(title) & "</title>")
+                sb.AppendLine("<title>" & htmltext(title) & "</title>")
                 sb.AppendLine("</head>")
                 sb.AppendLine("<body>")
                 If fwad <> "" Then sb.AppendLine("<iframe src=""" & fwad & """ height=""20%"" width=""100%"" frameborder=""0""></iframe>")
                 sb.AppendLine(cfc)
-                sb.AppendLine(Net.WebUtility.HtmlEncode(text).Replace(vbCrLf, vbLf).Replace(vbLf, "<br>" & vbCrLf))
+                sb.AppendLine(htmltext(text).Replace(vbCrLf, vbLf).Replace(vbLf, "<br>" & vbCrLf))
                 sb.AppendLine(cbc)
                 If bwad <> "" Then sb.AppendLine("<iframe src=""" & bwad & """ height=""15%"" width=""100%"" frameborder=""0""></iframe>")
                 sb.AppendLine("</body>")
@@ -75,6 +75,11 @@ Namespace Global.ExeNeaverRun.ClassLibrary
             hhc.AppendLine("</HTML>")
             File.WriteAllText(Path.Combine(pn, Path.GetFileName(pn.TrimEnd(Path.DirectorySeparatorChar)) & ".hhc"), hhc.ToString, en)
         End Sub
+
+        ' Only the characters that HTML reads as markup are escaped; the rest stay as the file has them.
+        Private Function htmltext(ByVal s As String) As String
+            Return s.Replace("&", "&amp;").Replace("<", "&lt;").Replace(">", "&gt;")
+        End Function
 
         Private Function sitemap(ByVal name As String, ByVal local As String) As String
             Dim s As String = "<LI> <OBJECT type=""text/sitemap"">" & vbCrLf & vbTab & "<param name=""Name"" value=""" & name & """>" & vbCrLf
