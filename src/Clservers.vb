@@ -88,11 +88,16 @@ Public Class Clservers
         End Select
     End Function
 
+    ' A value of the service's key; Nothing when the key or the value is missing.
+    Private Function regobject(ByVal svrname As String, ByVal name As String) As Object
+        Using rk As RegistryKey = Registry.LocalMachine.OpenSubKey(SERVICES & "\" & svrname)
+            If rk Is Nothing Then Return Nothing
+            Return rk.GetValue(name)
+        End Using
+    End Function
+
     Private Function regvalue(ByVal svrname As String, ByVal name As String) As String
-        Dim rk As RegistryKey = Registry.LocalMachine.OpenSubKey(SERVICES & "\" & svrname)
-        If rk Is Nothing Then Return ""
-        Dim v As Object = rk.GetValue(name)
-        rk.Close()
+        Dim v As Object = regobject(svrname, name)
         If v Is Nothing Then Return ""
         Return v.ToString
     End Function
@@ -101,9 +106,7 @@ Public Class Clservers
     ''' The service key whose DisplayName (or own name) is the given name; Nothing when none is.
     ''' </summary>
     Public Function findservice(ByVal displayname As String) As String
-        Dim rk As RegistryKey = Registry.LocalMachine.OpenSubKey(SERVICES)
-        If rk Is Nothing Then Return Nothing
-        For Each s As String In rk.GetSubKeyNames
+        For Each s As String In servicenames()
             If String.Compare(s, displayname, True) = 0 Or regvalue(s, "DisplayName") = displayname Then Return s
         Next
         Return Nothing
@@ -133,10 +136,7 @@ Public Class Clservers
     ''' The service names that the service lists in its DependOnService value.
     ''' </summary>
     Public Function dependon(ByVal svrname As String) As String()
-        Dim rk As RegistryKey = Registry.LocalMachine.OpenSubKey(SERVICES & "\" & svrname)
-        If rk Is Nothing Then Return New String() {}
-        Dim v As Object = rk.GetValue("DependOnService")
-        rk.Close()
+        Dim v As Object = regobject(svrname, "DependOnService")
         If TypeOf v Is String() Then Return CType(v, String())
         If v Is Nothing Then Return New String() {}
         Return New String() {v.ToString}

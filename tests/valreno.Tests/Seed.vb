@@ -33,7 +33,6 @@ Public Module Seed
 
     Public Function Row(ByVal lv As ListView, ByVal text As String) As ListViewItem
         Dim item As ListViewItem = lv.Items.Cast(Of ListViewItem).FirstOrDefault(Function(i) i.Text = text)
-        Application.DoEvents()
         If item IsNot Nothing Then item.Focused = True
         Return item
     End Function
