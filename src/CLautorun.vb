@@ -179,6 +179,7 @@ Public Class CLautorun
                         End With
                         lg.Items.Add(li)
                     Next
+                    rk.Close()
                 End If
             Next
         Catch ex As Exception
@@ -198,6 +199,7 @@ Public Class CLautorun
                     ' the value still shows an empty group.
                     lg = lv.Groups.Add(rk.ToString, rk.ToString)
                     Dim s As String = rk.GetValue(t.name)
+                    rk.Close()
                     ' VB string comparison treats Nothing and "" as equal, so both a missing and
                     ' an empty value are skipped.
                     If s = Nothing Then Continue For
@@ -237,6 +239,7 @@ Public Class CLautorun
                     li.Checked = True
                     ' The default value of InProcServer32 holds the DLL path.
                     Dim FileName As String = rk2.GetValue("")
+                    rk2.Close()
                     li.Tag = Me.mformat(Len(t.head.ToString())) + Me.mformat(Len(t.path.ToString())) + Me.mformat(Len(guid)) + Me.mformat(Len(DLLName.ToString())) + t.head.ToString + t.path.ToString + guid.ToString + DLLName.ToString()
                     Dim fileinfo As String
                     Dim filecor As String
@@ -250,6 +253,7 @@ Public Class CLautorun
                     End With
                     least.Items.Add(li)
                 Next
+                rk.Close()
             Next
         Catch ex As Exception
             MsgBox(ex.Message.ToString)
@@ -269,6 +273,8 @@ Public Class CLautorun
 
             Dim least As ListViewGroup = lv.Groups.Add(rk.ToString, rk.ToString)
             For Each guid As String In rk.GetSubKeyNames()                                          '遍历子类
+                ' The key opened last, at first the main one, is closed before the next is opened.
+                If rk IsNot Nothing Then rk.Close()
                 rk = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Active Setup\Installed Components\" + guid, RegistryKeyPermissionCheck.Default, Security.AccessControl.RegistryRights.ExecuteKey)
                 '打开每一条子类KEY
                 If rk Is Nothing Then Continue For
@@ -293,14 +299,15 @@ Public Class CLautorun
                     least.Items.Add(li)
                 End If
             Next guid
+            If rk IsNot Nothing Then rk.Close()
         Catch ex As Exception
         End Try
     End Sub
 
     Public Sub list_byvalueclass(ByVal lv As ListView)                       '显示文件
         If lv Is Nothing Then Return
+        Dim rk As RegistryKey = Nothing
         Try
-            Dim rk As RegistryKey
             Dim rk2 As RegistryKey
             rk = key_valueclass.head.OpenSubKey(key_valueclass.path, RegistryKeyPermissionCheck.Default, Security.AccessControl.RegistryRights.ExecuteKey)     '打开主类KEY
             If rk Is Nothing Then Return
@@ -313,7 +320,7 @@ Public Class CLautorun
                 Dim filename As String
                 ' Unlike list_byclassid, an unregistered CLSID still gets an item with an empty
                 ' path. file_info then reports the file as missing.
-                If rk2 Is Nothing Then filename = "" Else filename = rk2.GetValue("")
+                If rk2 Is Nothing Then filename = "" Else filename = rk2.GetValue("") : rk2.Close()
                 Dim li As ListViewItem = lv.Items.Add(guid)        '添加主列
                 li.Checked = True
                 li.Tag = Me.mformat(Len(key_valueclass.head.ToString())) + Me.mformat(Len(key_valueclass.path.ToString())) + Me.mformat(Len(guid)) + Me.mformat(Len(defaultvalue.ToString())) + key_valueclass.head.ToString + key_valueclass.path.ToString + guid + defaultvalue.ToString
@@ -324,9 +331,9 @@ Public Class CLautorun
                 End With
                 least.Items.Add(li)
             Next
-            rk.Close()
         Catch ex As Exception
         Finally
+            If rk IsNot Nothing Then rk.Close()
         End Try
     End Sub
 
@@ -341,6 +348,7 @@ Public Class CLautorun
             If rk Is Nothing Then Return
             Dim least As ListViewGroup = lv.Groups.Add(rk.ToString, rk.ToString)
             For Each s As String In rk.GetSubKeyNames
+                If rk_sub IsNot Nothing Then rk_sub.Close()
                 rk_sub = key_av.head.OpenSubKey(key_av.path + "\" + s, RegistryKeyPermissionCheck.Default, Security.AccessControl.RegistryRights.ExecuteKey)
                 If rk_sub Is Nothing Then Continue For
                 Dim value As String = rk_sub.GetValue("debugger")
@@ -368,11 +376,10 @@ Public Class CLautorun
                 End If
             Next
             rk.Close()
-            rk_sub.Close()
         Catch ex As Exception
             MsgBox(ex.Message.ToString)
         Finally
-
+            If rk_sub IsNot Nothing Then rk_sub.Close()
         End Try
 
 
@@ -420,9 +427,12 @@ Public Class CLautorun
     Private Function getpathfromstring(ByVal str As String) As String       '返回包含盘符的完整路径，如果未找到盘符，则返回system32下的文件
         Try
             Dim index1 As Short
-            ' The first dot in the whole string marks the extension, and the result keeps exactly
-            ' three characters after it. Input with no dot returns "".
-            index1 = str.IndexOfAny(".")          '以   .点为查找依据
+            ' The file name ends with the first dot whose letters run to the end, a space, a quote
+            ' or a comma, so a dot in a folder name is passed over and the extension may have any
+            ' length. index1 is the end of that name; input with no such dot returns "", and a
+            ' Nothing input throws, so the catch shows a message and returns "".
+            Dim ext As Text.RegularExpressions.Match = Text.RegularExpressions.Regex.Match(str, "\.\w+(?=$|[\s"",])")
+            index1 = If(ext.Success, ext.Index + ext.Length, -1)          '以   .点为查找依据
             If index1 = -1 Then Return ""
 
             Dim temp As String
@@ -433,18 +443,11 @@ Public Class CLautorun
 
             Dim strpath As String
             If index2 = -1 Then             '如果不含，则读取system32的文件路径
-                strpath = Environment.SystemDirectory + "\" + str
-                ' The dot is searched again because the added prefix shifted its position.
-                index1 = strpath.IndexOfAny(".")
-                ' Fewer than three characters after the dot, or a Nothing input, throws. The catch
-                ' then shows a message and returns "".
-                strpath = strpath.Substring(0, index1 + 4)
+                strpath = Environment.SystemDirectory + "\" + temp
             Else
                 ' Starting one character before ":\" keeps the drive letter and drops a leading
                 ' quote.
-                strpath = str.Substring(index2 - 1)
-                index1 = strpath.IndexOfAny(".")
-                strpath = strpath.Substring(0, index1 + 4)
+                strpath = temp.Substring(index2 - 1)
             End If
             Return strpath
         Catch ex As Exception

@@ -112,8 +112,13 @@ Public Class Clservers
         Return Nothing
     End Function
 
+    ''' <summary>
+    ''' Throws when no service has the name, rather than writing into the services key itself.
+    ''' </summary>
     Public Sub setSvrAuto(ByVal displayname As String, ByVal mode As sm)
-        Dim rk As RegistryKey = Registry.LocalMachine.OpenSubKey(SERVICES & "\" & findservice(displayname), True)
+        Dim svrname As String = findservice(displayname)
+        If svrname Is Nothing Then Throw New InvalidOperationException("没有找到服务 " & displayname)
+        Dim rk As RegistryKey = Registry.LocalMachine.OpenSubKey(SERVICES & "\" & svrname, True)
         rk.SetValue("Start", CInt(mode), RegistryValueKind.DWord)
         rk.Close()
     End Sub

@@ -145,9 +145,8 @@ Public Class clProcess
         Dim ThePro As Process = Process.GetProcessById(CInt(proid))
         Try
 
-            ' A single Try covers the whole loop, so the first failing module, such as a 64-bit
-            ' address that ToInt32 cannot hold, ends the listing silently and keeps the rows added
-            ' so far.
+            ' A single Try covers the whole loop, so the first failing module ends the listing
+            ' silently and keeps the rows added so far. Addresses are read as 64-bit values.
             For Each subprm As ProcessModule In ThePro.Modules
 
                 Dim mitem As ListViewItem = plvmoudle.Items.Add(subprm.ModuleName)
@@ -155,7 +154,7 @@ Public Class clProcess
                     '加载时内存
                     .Add(mformat(subprm.ModuleMemorySize))
                     '加载地址
-                    .Add(Hex(subprm.EntryPointAddress.ToInt32()).ToString())
+                    .Add(Hex(subprm.EntryPointAddress.ToInt64()).ToString())
                     '进程描述
                     .Add(subprm.FileVersionInfo.FileDescription)
                     ''路径
@@ -183,9 +182,14 @@ Public Class clProcess
                 Dim tathitem As ListViewItem = plvthread.Items.Add(SubProc.Id.ToString)
                 With tathitem.SubItems
                     '线程地址
-                    .Add(Hex(SubProc.StartAddress.ToInt32).ToString())
-                    '线程启动时间
-                    .Add(SubProc.StartTime.ToShortTimeString() + " 分")
+                    .Add(Hex(SubProc.StartAddress.ToInt64).ToString())
+                    ' A denied start time writes "null" in its column alone, as in List_process.
+                    Try
+                        '线程启动时间
+                        .Add(SubProc.StartTime.ToShortTimeString() + " 分")
+                    Catch ex As Exception
+                        .Add("null")
+                    End Try
                     '线程优先级别
                     .Add(SubProc.PriorityLevel.ToString)
                     '核心时间
@@ -259,6 +263,7 @@ Public Class clProcess
                 If mytemproc.Responding = False Then
                     lvitem.BackColor = Color.MistyRose
                 End If
+                mytemproc.Close()
             Next
         Catch ex As Exception
         End Try
@@ -287,7 +292,7 @@ Public Class clProcess
             ' SuspendThread and ResumeThread return -1 on failure and the previous suspend count
             ' otherwise; the hex literal &HFFFFFFFF is Integer -1 here, so the test matches.
             ' Suspends stack: a thread suspended twice needs two resumes before it runs again.
-            If C = &HFFFFFFFF Then Return False
+            If C = &HFFFFFFFF Then CloseHandle(R) : Return False
             If Not CloseHandle(R) Then Return False
             Return True
         Catch ex As Exception
@@ -303,7 +308,7 @@ Public Class clProcess
             R = OpenThread(THREAD_SUSPEND_RESUME, False, T_ID)
             If R = 0 Then Return False
             C = ResumeThread(R)
-            If C = &HFFFFFFFF Then Return False
+            If C = &HFFFFFFFF Then CloseHandle(R) : Return False
             If Not CloseHandle(R) Then Return False
             Return True
         Catch ex As Exception
@@ -313,15 +318,17 @@ Public Class clProcess
     End Function
     Public Function set_proc_pri(ByVal proid As Integer, ByVal pri As System.Diagnostics.ProcessPriorityClass) As Boolean
         Process.EnterDebugMode()
+        Dim theProc As Process = Nothing
         Try
-            Dim theProc As Process = Process.GetProcessById(proid)
+            theProc = Process.GetProcessById(proid)
             ' This throws if the process has exited or access is denied, and the method then
             ' returns False.
             theProc.PriorityClass = pri
-            theProc.Close()
             Return True
         Catch ex As Exception
             Return False
+        Finally
+            If theProc IsNot Nothing Then theProc.Close()
         End Try
     End Function
 

@@ -113,9 +113,8 @@ Public Class clProject
                 End If
             Next
 
-            ' OpenSubKey returns Nothing if this key has never been created. The With block then
-            ' throws, and the catch reports it and returns False.
-            With Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Applets\Regedit", True)
+            ' CreateSubKey opens the key for writing, and creates it when regedit has never been run.
+            With Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Applets\Regedit")
                 ' LastKey holds the path as regedit shows it in its tree, root node included.
                 .SetValue("LastKey", "我的电脑\" & regpath)
                 .Close()
@@ -134,8 +133,8 @@ Public Class clProject
     Public Function saveFavorites(ByVal name As String, ByVal regpath As String) As Boolean
         Try
             ' The value name is the label shown in regedit's Favorites menu. Saving the same name
-            ' again replaces the old path.
-            With Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Applets\Regedit\Favorites", True)
+            ' again replaces the old path. The key is created when no favourite was saved before.
+            With Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Applets\Regedit\Favorites")
                 .SetValue(name, "我的电脑\" & regpath)
                 .Close()
             End With
@@ -155,6 +154,7 @@ Public Class clProject
             Dim run_path As String = "regedit /E " & """" & name & """" & " " & """" & Replace(regpath, """", "") & """"
             Shell(run_path, AppWinStyle.MinimizedFocus)
         Catch ex As Exception
+            MsgBox(ex.Message.ToString)
         End Try
     End Sub
 
@@ -224,8 +224,8 @@ Public Class clProject
         Dim num As Integer
         Try
             num = FreeFile()
-            ' Append mode: each save adds to the end of an existing file.
-            FileOpen(num, filename, OpenMode.Append)
+            ' Output mode: the list replaces what an existing file held, as the save dialog asked.
+            FileOpen(num, filename, OpenMode.Output)
             For Each lvi As ListViewItem In lv.Items
                 For Each lvis As ListViewItem.ListViewSubItem In lvi.SubItems
                     Print(num, lvis.Text.Trim)
@@ -384,18 +384,20 @@ Public Class clProject
     ''' </summary>
     ''' <param name="key"></param>
     ''' <remarks></remarks>
-    Public Sub valreno_delregvalue(ByVal key As type_reg)
+    Public Function valreno_delregvalue(ByVal key As type_reg) As Boolean
         Try
             Dim regedt As Microsoft.Win32.RegistryKey
             ' A missing key, a missing value or denied access all end in the same permissions
-            ' message.
+            ' message, and False.
             regedt = key.head.OpenSubKey(key.path, True)
             regedt.DeleteValue(key.name)
             regedt.Close()
+            Return True
         Catch ex As Exception
             MsgBox("删除失败，没有足够的权限")
+            Return False
         End Try
-    End Sub
+    End Function
 
     ''' <summary>
     ''' 保存被删除的键值到local
@@ -412,6 +414,7 @@ Public Class clProject
             regmine.SetValue(Now.ToString, keystr)
             regmine.Close()
         Catch ex As Exception
+            MsgBox(ex.Message.ToString)
         End Try
     End Sub
 
@@ -421,7 +424,7 @@ Public Class clProject
     ''' </summary>
     ''' <param name="key"></param>
     ''' <remarks></remarks>
-    Public Sub valreno_backregvalue(ByVal key As type_reg)
+    Public Function valreno_backregvalue(ByVal key As type_reg) As Boolean
         Try
             Dim regedt As Microsoft.Win32.RegistryKey
             regedt = key.head.OpenSubKey(key.path, True)
@@ -429,10 +432,12 @@ Public Class clProject
             ' kind it had before deletion.
             regedt.SetValue(key.name, key.value)
             regedt.Close()
+            Return True
         Catch ex As Exception
-
+            MsgBox("恢复失败，项不存在或没有足够的权限")
+            Return False
         End Try
-    End Sub
+    End Function
 
     ''' <summary>
     ''' 将备份的注册内容显示在listview 可用formtexttoregtype 转换为type_reg
@@ -477,6 +482,7 @@ Public Class clProject
                     .Add(backstring.value.ToString)
                 End With
             Next
+            regedt.Close()
         Catch ex As Exception
 
         End Try

@@ -14,7 +14,7 @@ Public Class form_process_backrun
                 lv_process_back.Items.Add(aradd(i).ToString())
             Next
         Catch ex As Exception
-
+            MsgBox(ex.Message.ToString)
         End Try
 
     End Sub
@@ -54,6 +54,7 @@ Public Class form_process_backrun
 
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
         Dim filepath As String
+        Dim wr As System.IO.StreamWriter = Nothing
         Try
             SFD.FileName = ""
             SFD.Filter = "*.txt|*.txt"
@@ -61,9 +62,9 @@ Public Class form_process_backrun
                 Exit Sub
             End If
             filepath = SFD.FileName
-            ' The second argument True appends, so saving to an existing file adds the list after
-            ' its current contents.
-            Dim wr As New System.IO.StreamWriter(filepath, True, System.Text.Encoding.Default)
+            ' The second argument False overwrites, so the list replaces what an existing file held,
+            ' as the save dialog asked.
+            wr = New System.IO.StreamWriter(filepath, False, System.Text.Encoding.Default)
             For Each lvi As ListViewItem In lv_process_back.Items
                 wr.WriteLine(lvi.Text + "|")
             Next
@@ -72,7 +73,8 @@ Public Class form_process_backrun
             wr.Close()
             wr = Nothing
         Catch ex As Exception
-
+            If wr IsNot Nothing Then wr.Dispose()
+            MsgBox(ex.Message.ToString)
         End Try
     End Sub
 End Class

@@ -37,6 +37,7 @@ Public Class form_process_byfile
                 End If
             Loop
         Catch ex As Exception
+            MsgBox(ex.Message.ToString)
         End Try
         FileClose(l)
     End Sub
@@ -87,7 +88,7 @@ Public Class form_process_byfile
                 nr.addstopexerun(lvitem.Text)
             Next
         Catch ex As Exception
-
+            MsgBox(ex.Message.ToString)
         End Try
 
     End Sub
@@ -109,6 +110,8 @@ Public Class form_process_byfile
                 lvitem = lv.Items.Add(sr.GetValue(0).ToString)
                 lvitem.SubItems.Add("已经被:" + sr.GetValue(1).ToString + "计算机禁用")
             End While
+            ' Closing the reader closes its connection too.
+            sr.Close()
             Me.ToolStripStatusLabel1.Text = "完成"
 
         Catch ex As Exception

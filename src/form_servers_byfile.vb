@@ -91,11 +91,12 @@ Public Class form_servers_byfile
     Private Sub 禁用ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 禁用ToolStripMenuItem.Click
         Dim xclservers As New Clservers
         For Each litm As ListViewItem In lv.CheckedItems
-            ' The Try is inside the loop so one failing service does not stop the rest.
+            ' The Try is inside the loop so one failing service does not stop the rest; its error
+            ' is shown with its name.
             Try
                 xclservers.setSvrAuto(litm.Text, Clservers.sm.smfalse)
             Catch ex As Exception
-
+                MsgBox(litm.Text & vbCrLf & ex.Message)
             End Try
         Next
     End Sub
@@ -106,7 +107,7 @@ Public Class form_servers_byfile
             Try
                 xclservers.setSvrAuto(litm.Text, Clservers.sm.smbyhand)
             Catch ex As Exception
-
+                MsgBox(litm.Text & vbCrLf & ex.Message)
             End Try
         Next
     End Sub
@@ -117,7 +118,7 @@ Public Class form_servers_byfile
             Try
                 xclservers.setSvrAuto(litm.Text, Clservers.sm.smauto)
             Catch ex As Exception
-
+                MsgBox(litm.Text & vbCrLf & ex.Message)
             End Try
         Next
     End Sub
@@ -128,7 +129,7 @@ Public Class form_servers_byfile
             Try
                 xclservers.setSvrAuto(litm.Text, Clservers.sm.smsys)
             Catch ex As Exception
-
+                MsgBox(litm.Text & vbCrLf & ex.Message)
             End Try
         Next
     End Sub
@@ -143,7 +144,7 @@ Public Class form_servers_byfile
             Try
                 xclservers.setSvrStart(litm.Text, Clservers.st.ststart)
             Catch ex As Exception
-
+                MsgBox(litm.Text & vbCrLf & ex.Message)
             End Try
         Next
     End Sub
@@ -154,7 +155,7 @@ Public Class form_servers_byfile
             Try
                 xclservers.setSvrStart(litm.Text, Clservers.st.stpause)
             Catch ex As Exception
-
+                MsgBox(litm.Text & vbCrLf & ex.Message)
             End Try
         Next
     End Sub
@@ -169,7 +170,7 @@ Public Class form_servers_byfile
             Try
                 xclservers.setSvrStart(litm.Text, Clservers.st.ststop)
             Catch ex As Exception
-
+                MsgBox(litm.Text & vbCrLf & ex.Message)
             End Try
         Next
     End Sub

@@ -58,6 +58,7 @@ Public Class form_tool_chmhhc
             If pn = "" Then MsgBox("你还没有选择制作目录文件的文件夹") : Exit Sub
             clt.mhhc(pn, cen, sb)
         Catch ex As Exception
+            MsgBox(ex.Message.ToString)
         End Try
     End Sub
 
@@ -93,6 +94,7 @@ Public Class form_tool_chmhhc
                 End If
             Next
         Catch ex As Exception
+            MsgBox(ex.Message.ToString)
         End Try
     End Sub
 

@@ -39,9 +39,9 @@ Public Class form_tool_chmhtm
     Public Sub addext(ByVal ext As String)
         Try
             Dim s As String
-            ' A duplicate extension is skipped, so each one appears once in the list.
+            ' A duplicate extension, in any letter case, is skipped, so each one appears once in the list.
             For Each s In ComboBox.Items
-                If s = ext Then Return
+                If String.Equals(s, ext, StringComparison.OrdinalIgnoreCase) Then Return
             Next
 
             ComboBox.Items.Add(ext)
@@ -120,9 +120,10 @@ Public Class form_tool_chmhtm
     Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
         Try
             ' Rebuilt from all items. ComboBox is Sorted, so the shown string is in alphabetical
-            ' order, not the order of entry.
+            ' order, not the order of entry. An empty box, or an extension already listed in any
+            ' letter case, adds nothing.
             strext = ""
-            ComboBox.Items.Add(ComboBox.Text)
+            If ComboBox.Text <> "" AndAlso ComboBox.FindStringExact(ComboBox.Text) = -1 Then ComboBox.Items.Add(ComboBox.Text)
             For Each s As String In ComboBox.Items
                 strext += s
             Next
@@ -162,11 +163,12 @@ Public Class form_tool_chmhtm
                 Call initlv()
                 lvb = True
             End If
-            cfc = InputBox("请输入要在页首处添加的代码：")
-            ' Empty input, which is also what Cancel gives, leaves the list row as it was.
-            If cfc = "" Then
+            Dim code As String = InputBox("请输入要在页首处添加的代码：")
+            ' Empty input, which is also what Cancel gives, leaves the code and its row as they were.
+            If code = "" Then
                 Return
             End If
+            cfc = code
             If Lv.Items("cfc") Is Nothing Then
                 Dim lvi As ListViewItem = Lv.Items.Add("cfc", "页首代码", 0)
                 lvi.SubItems.Add(cfc)
@@ -183,10 +185,11 @@ Public Class form_tool_chmhtm
                 Call initlv()
                 lvb = True
             End If
-            cbc = InputBox("请输入要在页尾处添加的代码:")
-            If cbc = "" Then
+            Dim code As String = InputBox("请输入要在页尾处添加的代码:")
+            If code = "" Then
                 Return
             End If
+            cbc = code
             If Lv.Items("cbc") Is Nothing Then
                 Dim lvi As ListViewItem = Lv.Items.Add("cbc", "页尾代码", 0)
                 lvi.SubItems.Add(cbc)
@@ -203,11 +206,12 @@ Public Class form_tool_chmhtm
                 Call initlv()
                 lvb = True
             End If
-            fwad = InputBox("请输入要在首页处显示的网页:" + vbCrLf _
+            Dim page As String = InputBox("请输入要在首页处显示的网页:" + vbCrLf _
             + "(注:网页显示的高度为20%,宽度为100%,frame 框架)")
-            If fwad = "" Then
+            If page = "" Then
                 Return
             End If
+            fwad = page
             If Lv.Items("fwad") Is Nothing Then
                 Dim lvi As ListViewItem = Lv.Items.Add("fwad", "页首网页", 0)
                 lvi.SubItems.Add(fwad)
@@ -224,11 +228,12 @@ Public Class form_tool_chmhtm
                 Call initlv()
                 lvb = True
             End If
-            bwad = InputBox("请输入要在首尾处显示的网页:" + vbCrLf _
+            Dim page As String = InputBox("请输入要在首尾处显示的网页:" + vbCrLf _
             + "(注:网页显示的高度为15%,宽度为100%,frame 框架)")
-            If bwad = "" Then
+            If page = "" Then
                 Return
             End If
+            bwad = page
             If Lv.Items("bwad") Is Nothing Then
                 Dim lvi As ListViewItem = Lv.Items.Add("bwad", "页尾网页", 0)
                 lvi.SubItems.Add(bwad)
@@ -249,7 +254,10 @@ Public Class form_tool_chmhtm
         Dim tl As New cltool
         Try
             ' This replaces the settings rows with result rows. The settings stay in the fields,
-            ' so running again uses the same values.
+            ' so running again uses the same values, and the next setting switches the list back.
+            ' The tool bar waits until the run ends.
+            lvb = False
+            ToolStrip1.Enabled = False
             Lv.Columns.Clear()
             Lv.Columns.Add("文件路径", 500)
             Lv.Columns.Add("状态", 120)
@@ -260,8 +268,8 @@ Public Class form_tool_chmhtm
             For Each s As String In Directory.GetFiles(pn, "*.*", SearchOption.AllDirectories)
                 For Each t As String In ComboBox.Items
                     ' Path.GetExtension keeps the leading dot, so "C:\a\b.txt" gives ".txt". An
-                    ' extension typed by hand must include the dot to match.
-                    If t = Path.GetExtension(s) Then
+                    ' extension typed by hand must include the dot to match; letter case is ignored.
+                    If String.Equals(t, Path.GetExtension(s), StringComparison.OrdinalIgnoreCase) Then
                         Dim lvi As ListViewItem = Lv.Items.Add(s)
                         lvi.SubItems.Add("正在行中")
                         ' A failure marks the row unchecked and grey, and the loop goes on to the
@@ -275,15 +283,16 @@ Public Class form_tool_chmhtm
                             lvi.Checked = True
                             lvi.BackColor = Color.AliceBlue
                         End If
-                        ' Lets the list repaint after each file. Other clicks can also run here
-                        ' while the loop is still going.
+                        ' Lets the list repaint after each file.
                         My.Application.DoEvents()
                         Lv.EnsureVisible(lvi.Index)
                     End If
                 Next
             Next
         Catch ex As Exception
-
+            MsgBox(ex.Message.ToString)
+        Finally
+            ToolStrip1.Enabled = True
         End Try
     End Sub
     ''' <summary>
@@ -303,6 +312,7 @@ Public Class form_tool_chmhtm
         Try
             ' Picking files replaces the whole extension list rather than adding to it.
             ComboBox.Items.Clear()
+            strext = ""
             Call list_Extension()
         Catch ex As Exception
 
@@ -315,10 +325,11 @@ Public Class form_tool_chmhtm
                 Call initlv()
                 lvb = True
             End If
-            title = InputBox("请输入要设置的标题:" + vbCrLf)
-            If title = "" Then
+            Dim text As String = InputBox("请输入要设置的标题:" + vbCrLf)
+            If text = "" Then
                 Return
             End If
+            title = text
             If Lv.Items("title") Is Nothing Then
                 Dim lvi As ListViewItem = Lv.Items.Add("title", "标题", 0)
                 lvi.SubItems.Add(title)

@@ -81,10 +81,10 @@ Partial Public Class valreno
             ' The target list view is assigned before any listing call is made on clw.
             clw.listview = lvwin
 
-            ' Unlike the visible and hidden handlers, errors here are silently ignored and no
-            ' message box is shown.
+            ' As in the visible and hidden handlers, an error is shown in a message box.
             clw.listmainwin()
         Catch ex As Exception
+            MsgBox(ex.Message.ToString())
         End Try
     End Sub
 

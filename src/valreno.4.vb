@@ -450,9 +450,9 @@ Partial Public Class valreno
 
         Try
             ' Rows named Userinit or pointing at explorer.exe are never deleted or restored from
-            ' here. Both sides are lowercased, so the match ignores case.
+            ' here, and keep their tick. Both sides are lowercased, so the match ignores case.
             If lv_autorun.Items(e.Index).Text.ToLower = "Userinit".ToLower Or lv_autorun.Items(e.Index).SubItems(1).Text.ToLower = "explorer.exe" Then
-
+                e.NewValue = e.CurrentValue
                 Exit Sub
             End If
             ' ItemCheck fires before the check state changes, so Checked still holds the old
@@ -461,17 +461,22 @@ Partial Public Class valreno
             If lv_autorun.Items(e.Index).Checked = False Then
 
                 Dim valreno_pro As New clProject
-                valreno_pro.valreno_backregvalue(valreno_pro.formtexttoregtype(lv_autorun.Items(e.Index).Tag))
+                ' A value that cannot be written back leaves the row unticked.
+                If Not valreno_pro.valreno_backregvalue(valreno_pro.formtexttoregtype(lv_autorun.Items(e.Index).Tag)) Then e.NewValue = e.CurrentValue
 
             Else
                 Dim valreno_pro As New clProject
-                ' Cancel leaves the registry value untouched.
+                ' Cancel leaves the registry value untouched, and the row ticked.
                 If MsgBox("确定要删除此项嘛", MsgBoxStyle.OkCancel) = vbCancel Then
+                    e.NewValue = e.CurrentValue
                     Exit Sub
                 End If
                 ' The value is deleted first. The row's Tag is then passed on to
-                ' valreno_saveregvalue.
-                valreno_pro.valreno_delregvalue(valreno_pro.formtexttoregtype(lv_autorun.Items(e.Index).Tag))
+                ' valreno_saveregvalue; a value that could not be deleted keeps its tick.
+                If Not valreno_pro.valreno_delregvalue(valreno_pro.formtexttoregtype(lv_autorun.Items(e.Index).Tag)) Then
+                    e.NewValue = e.CurrentValue
+                    Exit Sub
+                End If
                 valreno_pro.valreno_saveregvalue(lv_autorun.Items(e.Index).Tag)
 
 

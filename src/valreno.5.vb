@@ -43,15 +43,16 @@ Partial Public Class valreno
         Try
             Process.EnterDebugMode()
             ' The program is added to the block list before it is killed, so the block stays
-            ' recorded even if Kill throws.
+            ' recorded even if Kill throws; the error is then shown.
             er.addstopexerun(lvproc.FocusedItem.Text & ".exe")
             Dim ppro As Process = Process.GetProcessById(lvproc.FocusedItem.SubItems(1).Text)
             ppro.Kill()
             lvproc.FocusedItem.Remove()
-            lvproc.Items.Item(lvproc.FocusedItem.Index).Selected = True
+            ' The row that takes the focus, if any, is selected.
+            If lvproc.FocusedItem IsNot Nothing Then lvproc.Items.Item(lvproc.FocusedItem.Index).Selected = True
             Process.LeaveDebugMode()
         Catch ex As Exception
-
+            MsgBox(ex.Message.ToString)
         End Try
       
         
@@ -63,9 +64,9 @@ Partial Public Class valreno
         Try
             ' Uses the row text as a thread ID, so this only acts on the intended thread while
             ' lvproc shows the thread view.
-            pcs.Thread_Suspend(Val(lvproc.FocusedItem.Text))
-            ' Light gray marks a suspended thread row, and resuming sets it back to white.
-            lvproc.FocusedItem.BackColor = Color.LightGray
+            ' Light gray marks a suspended thread row, and resuming sets it back to white; a thread
+            ' that could not be suspended or resumed keeps its colour.
+            If pcs.Thread_Suspend(Val(lvproc.FocusedItem.Text)) Then lvproc.FocusedItem.BackColor = Color.LightGray
         Catch ex As Exception
 
         End Try
@@ -75,8 +76,7 @@ Partial Public Class valreno
         ''线程恢复
         Dim pcs As New clProcess
         Try
-            pcs.Thread_Resume(Val(lvproc.FocusedItem.Text))
-            lvproc.FocusedItem.BackColor = Color.White
+            If pcs.Thread_Resume(Val(lvproc.FocusedItem.Text)) Then lvproc.FocusedItem.BackColor = Color.White
         Catch ex As Exception
 
         End Try
@@ -236,7 +236,7 @@ Partial Public Class valreno
             ' changes state.
             While fxsrv.Status <> ServiceControllerStatus.Paused
                 fxsrv.Refresh()
-                If (Now - st).Seconds = 30 Then
+                If (Now - st).TotalSeconds >= 30 Then
                     MsgBox("更改失败")
                     Return
                 End If
@@ -245,7 +245,7 @@ Partial Public Class valreno
 
             lvsvr.FocusedItem.SubItems(2).Text = fxsrv.Status.ToString
         Catch ex As Exception
-            MsgBox(ex.InnerException.Message)
+            MsgBox(If(ex.InnerException, ex).Message)
         End Try
 
     End Sub
@@ -266,7 +266,7 @@ Partial Public Class valreno
             Dim st As Date = Now()
             While fxsrv.Status <> ServiceControllerStatus.Running
                 fxsrv.Refresh()
-                If (Now - st).Seconds = 30 Then
+                If (Now - st).TotalSeconds >= 30 Then
                     MsgBox("更改失败")
                     Return
                 End If
@@ -275,7 +275,7 @@ Partial Public Class valreno
 
             lvsvr.FocusedItem.SubItems(2).Text = fxsrv.Status.ToString
         Catch ex As Exception
-            MsgBox(ex.InnerException.Message)
+            MsgBox(If(ex.InnerException, ex).Message)
         End Try
 
     End Sub
@@ -296,7 +296,7 @@ Partial Public Class valreno
             Dim st As Date = Now()
             While fxsrv.Status <> ServiceControllerStatus.Stopped
                 fxsrv.Refresh()
-                If (Now - st).Seconds = 30 Then
+                If (Now - st).TotalSeconds >= 30 Then
                     MsgBox("更改失败")
                     Return
                 End If
@@ -305,7 +305,7 @@ Partial Public Class valreno
 
             lvsvr.FocusedItem.SubItems(2).Text = fxsrv.Status.ToString
         Catch ex As Exception
-            MsgBox(ex.InnerException.Message)
+            MsgBox(If(ex.InnerException, ex).Message)
         End Try
 
     End Sub
@@ -327,7 +327,7 @@ Partial Public Class valreno
             Dim st As Date = Now()
             While fxsrv.Status <> ServiceControllerStatus.Running
                 fxsrv.Refresh()
-                If (Now - st).Seconds = 30 Then
+                If (Now - st).TotalSeconds >= 30 Then
                     MsgBox("更改失败")
                     Return
                 End If
@@ -336,9 +336,13 @@ Partial Public Class valreno
 
             lvsvr.FocusedItem.SubItems(2).Text = fxsrv.Status.ToString
         Catch ex As Exception
-            MsgBox(ex.InnerException.Message)
-            ' Shows the status the service reached even when starting it threw an exception.
-            lvsvr.FocusedItem.SubItems(2).Text = fxsrv.Status.ToString
+            MsgBox(If(ex.InnerException, ex).Message)
+            ' Shows the status the service reached even when starting it threw an exception, when
+            ' there is a row and a status to show.
+            Try
+                lvsvr.FocusedItem.SubItems(2).Text = fxsrv.Status.ToString
+            Catch
+            End Try
         End Try
     End Sub
 

@@ -23,11 +23,11 @@ Partial Public Class valreno
             If SFD.ShowDialog = Windows.Forms.DialogResult.Cancel Then Exit Sub
             filepathname = SFD.FileName
             iFile = FreeFile()
-            ' Append mode keeps what the chosen file already holds and adds the new lines after
-            ' it; a file that does not exist is created.
-            FileOpen(iFile, filepathname, OpenMode.Append)
+            ' Output mode replaces what the chosen file held, as the save dialog asked; a file that
+            ' does not exist is created.
+            FileOpen(iFile, filepathname, OpenMode.Output)
             ' Only checked rows of the service list are written; with none checked the file is
-            ' left unchanged.
+            ' left empty.
             For Each m In lvsvr.CheckedItems
                 ' Print writes no line break of its own, so one is written after each name.
                 Print(iFile, m.Text.Trim)
@@ -35,6 +35,7 @@ Partial Public Class valreno
             Next
             FileClose(iFile)
         Catch ex As Exception
+            FileClose(iFile)
             MsgBox("保存失败")
         End Try
 
@@ -101,7 +102,7 @@ Partial Public Class valreno
             If MsgBox("确实要阻止此程序(" & CStr(lvfilename) & ")的运行吗?", MsgBoxStyle.OkCancel) = MsgBoxResult.Cancel Then Exit Sub
             open.addstopexerun((lvfilename))
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 

@@ -8,6 +8,12 @@ Public Class AutorunTests
     <Fact>
     Public Sub SplitButtonListsSeededStartupEntries()
         Seed.Value(Registry.CurrentUser, RUNKEY, "runtool", "/opt/none/runtool.exe -quiet")
+        ' A real program in a folder with a dot in its name, whose description is its assembly's name;
+        ' written with backslashes, which Mono maps (MONO_IOMAP) as it does for the system folder.
+        Dim dotted As String = IO.Path.Combine(Seed.Temp(), "my.tools", "app.exe")
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(dotted))
+        IO.File.Copy(GetType(Global.valreno.valreno).Assembly.Location, dotted)
+        Seed.Value(Registry.CurrentUser, RUNKEY, "dottedtool", dotted.Replace("/", "\") & " /quiet")
         UI.Run(Sub()
                    Dim f = Seed.Main()
                    f.ToolStripSplitButton2.PerformButtonClick()
@@ -15,6 +21,7 @@ Public Class AutorunTests
                    Assert.Equal("/opt/none/runtool.exe -quiet", item.SubItems(1).Text)
                    Assert.Equal("文件不存在", item.SubItems(2).Text)
                    Assert.Equal("HKEY_CURRENT_USER\" & RUNKEY, item.Group.Header, ignoreCase:=True)
+                   Assert.Equal({"valreno", "valreno"}, {Seed.Row(f.lv_autorun, "dottedtool").SubItems(2).Text, Seed.Row(f.lv_autorun, "dottedtool").SubItems(3).Text})
                End Sub)
     End Sub
 
@@ -74,7 +81,7 @@ Public Class AutorunTests
     <Fact>
     Public Sub BookmarkWritesTheFavoriteAndABlankNameIsRefused()
         Const FAV As String = "Software\Microsoft\Windows\CurrentVersion\Applets\Regedit\Favorites"
-        Registry.CurrentUser.CreateSubKey(FAV).Close()
+        ' No favourite was ever saved in regedit, so the Favorites key is not there yet.
         Seed.Value(Registry.CurrentUser, RUNKEY, "favtool", "/opt/none/favtool.exe")
         Dim said As New List(Of String)
         UI.Run(Sub()
@@ -92,12 +99,15 @@ Public Class AutorunTests
     Public Sub SaveWritesTheListedRows()
         Seed.Value(Registry.CurrentUser, RUNKEY, "savetool", "/opt/none/savetool.exe")
         Dim file As String = IO.Path.Combine(Seed.Temp(), "autorun.txt")
+        IO.File.WriteAllText(file, "an older list")
         UI.Run(Sub()
                    Dim f = Seed.Main()
                    f.ToolStripSplitButton2.PerformButtonClick()
-                   UI.Answer(Sub() f.保存ToolStripMenuItem.PerformClick(), UI.Pick(file))
+                   ' Replacing the existing file is confirmed in the dialog.
+                   UI.Answer(Sub() f.保存ToolStripMenuItem.PerformClick(), UI.Pick(file), UI.Ok())
                End Sub)
         Assert.Contains("savetool" & Space(10) & "/opt/none/savetool.exe", IO.File.ReadAllText(file))
+        Assert.DoesNotContain("an older list", IO.File.ReadAllText(file))
     End Sub
 
     <Fact>

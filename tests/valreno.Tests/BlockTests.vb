@@ -27,6 +27,11 @@ Public Class BlockTests
                    back.ToolStripButton1.PerformClick()
                    Assert.DoesNotContain("blocka.exe", names())
                    Assert.Contains("blockb.exe", names())
+                   ' Saving over an existing file, once the dialog's replace question is confirmed.
+                   Dim saved As String = IO.Path.Combine(Seed.Temp(), "blocked.txt")
+                   IO.File.WriteAllText(saved, "an older list")
+                   UI.Answer(Sub() back.ToolStripButton3.PerformClick(), UI.Pick(saved), UI.Ok())
+                   Assert.Equal(names().Select(Function(n) n & "|"), IO.File.ReadAllLines(saved))
                End Sub)
         Assert.Null(Registry.LocalMachine.OpenSubKey(IFEO & "\blocka.exe"))
     End Sub

@@ -51,15 +51,30 @@ Public Class ServiceTests
         Service("svcfile", "File Service")
         Dim list As String = IO.Path.Combine(Seed.Temp(), "services.txt")
         IO.File.WriteAllText(list, "File Service" & vbCrLf & "x" & vbCrLf & " Other Service" & vbCrLf)
+        Dim said As New List(Of String)
         UI.Run(Sub()
                    Dim f As New Global.valreno.form_servers_byfile
                    f.Show()
                    UI.Answer(Sub() f.ToolStripButton1.PerformClick(), UI.Pick(list))
                    Assert.Equal({"File Service", "Other Service"}, f.lv.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
-                   f.lv.Items(0).Checked = True
-                   f.禁用ToolStripMenuItem.PerformClick()
+                   f.ToolStripButton5.PerformClick()
+                   ' Other Service is not installed: the change fails for it alone, and says so.
+                   UI.Answer(Sub() f.禁用ToolStripMenuItem.PerformClick(), UI.Read(said))
                End Sub)
         Assert.Equal(4, Start("svcfile"))
+        Assert.Contains("Other Service", said.Single())
+        Assert.Null(Seed.Read(Registry.LocalMachine, SERVICES, "Start"))
+    End Sub
+
+    <Fact>
+    Public Sub StateChangesWithNoRowFocusedSayWhyAndKeepTheWindow()
+        Dim said As New List(Of String)
+        UI.Run(Sub()
+                   Dim f = Seed.Main()
+                   UI.Answer(Sub() f.暂停ToolStripMenuItem.PerformClick(), UI.Read(said))
+                   UI.Answer(Sub() f.启动ToolStripMenuItem.PerformClick(), UI.Read(said))
+               End Sub)
+        Assert.Equal(2, said.Count)
     End Sub
 
     <Fact>

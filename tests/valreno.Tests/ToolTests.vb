@@ -12,26 +12,37 @@ Public Class ToolTests
         IO.Directory.CreateDirectory(IO.Path.Combine(dir, "sub"))
         IO.File.WriteAllText(IO.Path.Combine(dir, "sub", "two.txt"), "two")
         IO.File.WriteAllText(IO.Path.Combine(dir, "three.dat"), "three")
+        IO.File.WriteAllText(IO.Path.Combine(dir, "four"), "four")
+        IO.File.WriteAllText(IO.Path.Combine(dir, "five.TXT"), "five")
         UI.Run(Sub()
                    Dim f As New Global.valreno.form_tool_chmhtm
                    f.Show()
                    f.FBD.SelectedPath = dir
                    UI.Answer(Sub() f.ToolStripButton1.PerformClick(), UI.Ok())
-                   UI.Answer(Sub() f.标题ToolStripMenuItem.PerformClick(), UI.Ok("书名"))
-                   UI.Answer(Sub() f.开始处ToolStripMenuItem.PerformClick(), UI.Ok("<div>head</div>"))
-                   UI.Answer(Sub() f.插入网页ToolStripMenuItem.PerformClick(), UI.Ok("top.htm"))
-                   f.ComboBox.Text = ".txt"
-                   f.ToolStripButton5.PerformClick()
+                   ' Each setting is given, then its prompt is opened again and cancelled.
+                   For Each setting In {Tuple.Create(f.标题ToolStripMenuItem, "书名"), Tuple.Create(f.开始处ToolStripMenuItem, "<div>head</div>"), Tuple.Create(f.结尾处ToolStripMenuItem, "<div>foot</div>"), Tuple.Create(f.插入网页ToolStripMenuItem, "top.htm"), Tuple.Create(f.插入网页在ToolStripMenuItem, "bottom.htm")}
+                       UI.Answer(Sub() setting.Item1.PerformClick(), UI.Ok(setting.Item2))
+                       UI.Answer(Sub() setting.Item1.PerformClick(), UI.Cancel())
+                   Next
+                   ' The same extension twice, and an empty box, add nothing.
+                   For Each ext As String In {".txt", ".txt", ""}
+                       f.ComboBox.Text = ext
+                       f.ToolStripButton5.PerformClick()
+                   Next
                    f.ToolStripButton3.PerformClick()
-                   Assert.Equal(2, f.Lv.Items.Count)
+                   Assert.Equal(3, f.Lv.Items.Count)
                    Assert.All(f.Lv.Items.Cast(Of ListViewItem), Sub(i) Assert.Equal("已完成", i.SubItems(1).Text))
                End Sub)
         Dim page As String = IO.File.ReadAllText(IO.Path.Combine(dir, "one.htm"), Encoding.Default)
         Assert.Contains("<title>书名</title>", page)
         Assert.True(page.IndexOf("<div>head</div>") < page.IndexOf("first &lt;line&gt;<br>"))
         Assert.Contains("<iframe src=""top.htm"" height=""20%"" width=""100%""", page)
+        Assert.True(page.IndexOf("first &lt;line&gt;<br>") < page.IndexOf("<div>foot</div>"))
+        Assert.Contains("<iframe src=""bottom.htm"" height=""15%"" width=""100%""", page)
         Assert.True(IO.File.Exists(IO.Path.Combine(dir, "sub", "two.htm")))
+        Assert.True(IO.File.Exists(IO.Path.Combine(dir, "five.htm")))
         Assert.False(IO.File.Exists(IO.Path.Combine(dir, "three.htm")))
+        Assert.False(IO.File.Exists(IO.Path.Combine(dir, "four.htm")))
     End Sub
 
     <Fact>
@@ -43,7 +54,7 @@ Public Class ToolTests
                    UI.Answer(Sub() f.ToolStripButton1.PerformClick(), UI.Ok())
                    f.ComboBox.Text = ".txt"
                    f.ToolStripButton5.PerformClick()
-                   f.ToolStripButton3.PerformClick()
+                   UI.Answer(Sub() f.ToolStripButton3.PerformClick(), UI.Ok())
                    Assert.Empty(f.Lv.Items)
                End Sub)
     End Sub

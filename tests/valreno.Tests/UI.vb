@@ -72,12 +72,13 @@ Public Module UI
     End Function
 
     ''' <summary>
-    ''' Answers a file dialog with path (Mono shows it as a form with a file name box).
+    ''' Answers a file dialog with path (Mono shows it as a form with a file name box). The click
+    ''' is posted, so that a question it asks (replace the existing file?) comes to the next answer.
     ''' </summary>
     Public Function Pick(ByVal path As String) As Action(Of Form)
         Return Sub(f)
                    Controls(f).OfType(Of ComboBox).First(Function(c) c.GetType Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
-                   f.AcceptButton.PerformClick()
+                   f.BeginInvoke(New Action(AddressOf f.AcceptButton.PerformClick))
                End Sub
     End Function
 
