@@ -38,11 +38,9 @@ Public Class form_tool_chmhtm
     End Sub
     Public Sub addext(ByVal ext As String)
         Try
-            Dim s As String
-            ' A duplicate extension, in any letter case, is skipped, so each one appears once in the list.
-            For Each s In ComboBox.Items
-                If String.Equals(s, ext, StringComparison.OrdinalIgnoreCase) Then Return
-            Next
+            ' A duplicate extension, in any letter case, is skipped, so each one appears once in the list;
+            ' the same check as the add button's.
+            If ComboBox.FindStringExact(ext) <> -1 Then Return
 
             ComboBox.Items.Add(ext)
             ' Extensions are joined with no separator, ".txt" and ".htm" show as ".txt.htm". The
