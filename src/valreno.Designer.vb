@@ -1,6 +1,8 @@
 Partial Class valreno
     Inherits System.Windows.Forms.Form
 
+#Region " Windows 窗体设计器生成的代码 "
+
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
@@ -2526,5 +2528,7 @@ Partial Class valreno
         Me.PerformLayout()
 
     End Sub
+
+#End Region
 
 End Class

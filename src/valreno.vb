@@ -6,6 +6,9 @@ Imports System.Math
 Imports System.Object
 Imports System.Threading.Thread
 Imports ExeNeaverRun
+Imports System.Drawing
+Imports System.Net.Sockets
+Imports Microsoft.VisualBasic.CompilerServices
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class valreno
     Inherits System.Windows.Forms.Form
