@@ -15,7 +15,7 @@ Public Class CLautorun
         Dim name As String
         Dim type As RegistryValueKind
         Dim value As String
-        Dim tooptip As String
+        Dim tooltip As String
     End Structure
 
     ''' <summary>
@@ -175,7 +175,7 @@ Public Class CLautorun
                         With li.SubItems
                             .Add(value)
                             .Add(Me.file_info(value))
-                            .Add(Me.file_Cor(value))
+                            .Add(Me.file_company(value))
                         End With
                         lg.Items.Add(li)
                     Next
@@ -209,7 +209,7 @@ Public Class CLautorun
                     With li.SubItems
                         .Add(s)
                         .Add(Me.file_info(s))
-                        .Add(Me.file_Cor(s))
+                        .Add(Me.file_company(s))
                     End With
                     lg.Items.Add(li)
                 End If
@@ -227,7 +227,7 @@ Public Class CLautorun
                 Dim rk As RegistryKey = t.head.OpenSubKey(t.path, RegistryKeyPermissionCheck.Default, Security.AccessControl.RegistryRights.ExecuteKey)        '打开classid key，获取GUID
                 Dim rk2 As RegistryKey                                                              '打开inprocserve32 key，获取DLLNAME
                 If rk Is Nothing Then Continue For
-                Dim least As ListViewGroup = lv.Groups.Add(rk.ToString, rk.ToString)
+                Dim lg As ListViewGroup = lv.Groups.Add(rk.ToString, rk.ToString)
                 For Each guid As String In rk.GetValueNames()                                   '遍历classno，获取所有GUID
                     ' The value data becomes the item text; the DLL path comes from the class
                     ' registration instead.
@@ -242,16 +242,16 @@ Public Class CLautorun
                     rk2.Close()
                     li.Tag = Me.mformat(Len(t.head.ToString())) + Me.mformat(Len(t.path.ToString())) + Me.mformat(Len(guid)) + Me.mformat(Len(DLLName.ToString())) + t.head.ToString + t.path.ToString + guid.ToString + DLLName.ToString()
                     Dim fileinfo As String
-                    Dim filecor As String
+                    Dim filecompany As String
                     With li.SubItems
                         FileName = Me.getpathfromstring(FileName)
                         .Add(FileName)      '添加文件路径
                         fileinfo = Me.file_info(FileName)
-                        filecor = Me.file_Cor(FileName)
+                        filecompany = Me.file_company(FileName)
                         .Add(fileinfo)
-                        .Add(filecor)
+                        .Add(filecompany)
                     End With
-                    least.Items.Add(li)
+                    lg.Items.Add(li)
                 Next
                 rk.Close()
             Next
@@ -271,7 +271,7 @@ Public Class CLautorun
             Dim rk As RegistryKey = key_subclass.head.OpenSubKey(key_subclass.path)         '尝试打开子类的总KEY
             If rk Is Nothing Then Return            '如果不支持，则返回
 
-            Dim least As ListViewGroup = lv.Groups.Add(rk.ToString, rk.ToString)
+            Dim lg As ListViewGroup = lv.Groups.Add(rk.ToString, rk.ToString)
             For Each guid As String In rk.GetSubKeyNames()                                          '遍历子类
                 ' The key opened last, at first the main one, is closed before the next is opened.
                 If rk IsNot Nothing Then rk.Close()
@@ -294,9 +294,9 @@ Public Class CLautorun
                     With li.SubItems
                         .Add(Me.getpathfromstring(stubpath))
                         .Add(Me.file_info(Me.getpathfromstring(stubpath)))
-                        .Add(Me.file_Cor(stubpath))
+                        .Add(Me.file_company(stubpath))
                     End With
-                    least.Items.Add(li)
+                    lg.Items.Add(li)
                 End If
             Next guid
             If rk IsNot Nothing Then rk.Close()
@@ -311,7 +311,7 @@ Public Class CLautorun
             Dim rk2 As RegistryKey
             rk = key_valueclass.head.OpenSubKey(key_valueclass.path, RegistryKeyPermissionCheck.Default, Security.AccessControl.RegistryRights.ExecuteKey)     '打开主类KEY
             If rk Is Nothing Then Return
-            Dim least As ListViewGroup = lv.Groups.Add(rk.ToString, rk.ToString)
+            Dim lg As ListViewGroup = lv.Groups.Add(rk.ToString, rk.ToString)
             ' Here the value name is the item text and the value data is the CLSID, the reverse of
             ' list_byclassid.
             For Each guid As String In rk.GetValueNames()
@@ -327,9 +327,9 @@ Public Class CLautorun
                 With li.SubItems
                     .Add(filename)
                     .Add(Me.file_info(filename))
-                    .Add(Me.file_Cor(filename))
+                    .Add(Me.file_company(filename))
                 End With
-                least.Items.Add(li)
+                lg.Items.Add(li)
             Next
         Catch ex As Exception
         Finally
@@ -346,7 +346,7 @@ Public Class CLautorun
         Try
             Dim rk As RegistryKey = key_av.head.OpenSubKey(key_av.path, RegistryKeyPermissionCheck.Default, Security.AccessControl.RegistryRights.ExecuteKey)
             If rk Is Nothing Then Return
-            Dim least As ListViewGroup = lv.Groups.Add(rk.ToString, rk.ToString)
+            Dim lg As ListViewGroup = lv.Groups.Add(rk.ToString, rk.ToString)
             For Each s As String In rk.GetSubKeyNames
                 If rk_sub IsNot Nothing Then rk_sub.Close()
                 rk_sub = key_av.head.OpenSubKey(key_av.path + "\" + s, RegistryKeyPermissionCheck.Default, Security.AccessControl.RegistryRights.ExecuteKey)
@@ -370,8 +370,8 @@ Public Class CLautorun
                             li.ToolTipText = "危险文件，AV病毒特征"
                         End If
                         .Add(Me.file_info(value))
-                        .Add(Me.file_Cor(value))
-                        least.Items.Add(li)
+                        .Add(Me.file_company(value))
+                        lg.Items.Add(li)
                     End With
                 End If
             Next
@@ -404,7 +404,7 @@ Public Class CLautorun
         End Try
 
     End Function
-    Private Function file_Cor(ByVal path As String) As String      '判断文件制造商
+    Private Function file_company(ByVal path As String) As String      '判断文件制造商
         Try
             path = Me.getpathfromstring(path)
             If System.IO.File.Exists(path) Then

@@ -36,7 +36,7 @@ Public Class Clservers
         End Set
     End Property
 
-    WriteOnly Property initdevicview() As ListView
+    WriteOnly Property initdeviceview() As ListView
         Set(ByVal value As ListView)
             lvdevice = value
             initview(lvdevice, False)

@@ -3,7 +3,7 @@ Option Strict On
 Imports System.Runtime.InteropServices
 Public Class clProcess
     Dim plvproc As ListView = Nothing
-    Dim plvmoudle As ListView = Nothing
+    Dim plvmodule As ListView = Nothing
     Dim plvthread As ListView = Nothing
     Dim lv As ListView
 #Region "线程Api函数"
@@ -61,12 +61,12 @@ Public Class clProcess
    
 
     ''' <summary>
-    ''' Column order must match the sub-items added in list_moudle.
+    ''' Column order must match the sub-items added in list_module.
     ''' </summary>
-    Private Sub initplvmoudle()
-        plvmoudle.Items.Clear()
-        plvmoudle.Groups.Clear()
-        With plvmoudle.Columns
+    Private Sub initplvmodule()
+        plvmodule.Items.Clear()
+        plvmodule.Groups.Clear()
+        With plvmodule.Columns
             .Clear()
             .Add("模块名称", 100)
             .Add("加载时内存使用", 60, HorizontalAlignment.Right)
@@ -120,26 +120,26 @@ Public Class clProcess
     End Property
     Property mListView() As ListView
         Get
-            Return plvmoudle
+            Return plvmodule
         End Get
         Set(ByVal value As ListView)
-            plvmoudle = value
-            initplvmoudle()
+            plvmodule = value
+            initplvmodule()
         End Set
     End Property
 
     '遍历模块
-    Public Sub list_moudle(ByVal proid As Long)
-        If plvmoudle Is Nothing Then
+    Public Sub list_module(ByVal proid As Long)
+        If plvmodule Is Nothing Then
             MsgBox("请初始化mlistview属性")
             Exit Sub
         End If
         ' Debug mode is turned on before the process is opened so that modules of other users'
         ' processes can be read. It is turned off again at the end.
         Process.EnterDebugMode()
-        plvmoudle.Items.Clear()
+        plvmodule.Items.Clear()
         ' With the sorter removed, rows keep insertion order and are not re-sorted on every Add.
-        plvmoudle.ListViewItemSorter = Nothing
+        plvmodule.ListViewItemSorter = Nothing
         ' This is outside the Try. If no process has this id, or the Long is beyond Integer range,
         ' the exception reaches the caller.
         Dim ThePro As Process = Process.GetProcessById(CInt(proid))
@@ -149,7 +149,7 @@ Public Class clProcess
             ' silently and keeps the rows added so far. Addresses are read as 64-bit values.
             For Each subprm As ProcessModule In ThePro.Modules
 
-                Dim mitem As ListViewItem = plvmoudle.Items.Add(subprm.ModuleName)
+                Dim mitem As ListViewItem = plvmodule.Items.Add(subprm.ModuleName)
                 With mitem.SubItems
                     '加载时内存
                     .Add(mformat(subprm.ModuleMemorySize))

@@ -186,7 +186,7 @@ Public Class clProject
     ''' 运行系统配置
     ''' </summary>
     ''' <remarks></remarks>
-    Public Sub runfiel_msconfig()
+    Public Sub runfile_msconfig()
         Try
             Dim msconfig_path As String
             msconfig_path = Environment.SystemDirectory & "\msconfig.exe"
@@ -201,15 +201,15 @@ Public Class clProject
     End Sub
 
     ''' <summary>
-    ''' 运行系统配置
+    ''' 运行系统编辑器
     ''' </summary>
     ''' <remarks></remarks>
     Public Sub runfile_sysedit()
         Try
-            Dim msconfig_path As String
-            msconfig_path = Environment.SystemDirectory & "\sysedit.exe"
-            If My.Computer.FileSystem.FileExists(msconfig_path) Then
-                runfile(msconfig_path)
+            Dim sysedit_path As String
+            sysedit_path = Environment.SystemDirectory & "\sysedit.exe"
+            If My.Computer.FileSystem.FileExists(sysedit_path) Then
+                runfile(sysedit_path)
             Else
                 MsgBox("系统没有安装此程序,你可以通过本软件完成其功能", MsgBoxStyle.Information)
             End If
@@ -220,7 +220,7 @@ Public Class clProject
     ''' <summary>
     '''   保存listview内容到text 分隔为空格
     ''' </summary>
-    Public Sub saveetextfile(ByVal lv As ListView, ByVal filename As String)
+    Public Sub savetextfile(ByVal lv As ListView, ByVal filename As String)
         Dim num As Integer
         Try
             num = FreeFile()
@@ -248,7 +248,7 @@ Public Class clProject
     ''' </summary>
     ''' <param name="fp"></param>
     ''' <remarks></remarks>
-    Public Sub moudle_regedit(ByVal fp As String)
+    Public Sub module_regedit(ByVal fp As String)
         Dim fp_new As String = """" & fp & """"
         Dim appid As Integer
         Try
@@ -271,7 +271,7 @@ Public Class clProject
     ''' </summary>
     ''' <param name="fp"></param>
     ''' <remarks></remarks>
-    Public Sub moudle_unregedit(ByVal fp As String)
+    Public Sub module_unregedit(ByVal fp As String)
         Dim fp_new As String = """" & fp & """"
         Dim appid As Integer
         Try
@@ -279,7 +279,7 @@ Public Class clProject
                 Exit Sub
             End If
             ' The path is logged before unregistering, so a record exists even if regsvr32 fails.
-            Call moudle_savetextfile(fp)
+            Call module_savetextfile(fp)
             appid = Shell("regsvr32 /u " & fp_new, AppWinStyle.MinimizedFocus)
             If appid = 0 Then
                 MsgBox("注销文件失败", MsgBoxStyle.Information, "检查你的权限")
@@ -294,7 +294,7 @@ Public Class clProject
     ''' </summary>
     ''' <param name="filename"></param>
     ''' <remarks></remarks>
-    Public Sub moudle_savetextfile(ByVal filename As String)
+    Public Sub module_savetextfile(ByVal filename As String)
         Dim num As Integer
         Try
             Dim temp_filename As String = My.Application.Info.DirectoryPath & "\unregedit.text"
@@ -311,14 +311,14 @@ Public Class clProject
 
     ''' <summary>
     ''' One registry value decoded by formtexttoregtype. Only head, path, name and value are filled
-    ''' in there. Type and tooptip stay at their defaults.
+    ''' in there. Type and tooltip stay at their defaults.
     ''' </summary>
     Public Structure type_reg
         Dim head As Microsoft.Win32.RegistryKey
         Dim path, name As String
         Dim type As Microsoft.Win32.RegistryValueKind
         Dim value As String
-        Dim tooptip As String
+        Dim tooltip As String
 
     End Structure
 
@@ -337,16 +337,16 @@ Public Class clProject
             ' "017004003005HKEY_CURRENT_USERSoftnamvalue" gives root at 12 (17 chars), path "Soft"
             ' at 29, name "nam" at 33 and value "value" at 36. Each field can be at most 999
             ' chars.
-            Dim maxLength As Int16 = Val(text.Substring(0, 3))
+            Dim headLength As Int16 = Val(text.Substring(0, 3))
             Dim pathLength As Int16 = Val(text.Substring(3, 3))
             Dim nameLength As Int16 = Val(text.Substring(6, 3))
             Dim valueLength As Int16 = Val(text.Substring(9, 3))
-            Dim head As String = text.Substring(12, maxLength)
-            Dim path As String = text.Substring(maxLength + 12, pathLength)
-            Dim name As String = text.Substring(pathLength + maxLength + 12, nameLength)
+            Dim head As String = text.Substring(12, headLength)
+            Dim path As String = text.Substring(headLength + 12, pathLength)
+            Dim name As String = text.Substring(pathLength + headLength + 12, nameLength)
             ' If the text is shorter than the lengths claim, Substring throws, the error is
             ' swallowed, and the function returns an empty type_reg whose head is Nothing.
-            Dim value As String = text.Substring(nameLength + pathLength + maxLength + 12, valueLength)
+            Dim value As String = text.Substring(nameLength + pathLength + headLength + 12, valueLength)
 
             ' RegistryKey.ToString gives the root name, such as "HKEY_LOCAL_MACHINE", so head must
             ' be spelled exactly that way. An unknown root leaves head as Nothing after the

@@ -42,9 +42,9 @@ Namespace Global.ExeNeaverRun.ClassLibrary
         ''' <summary>
         ''' Writes pn\(folder name).hhc in encoding en for the tree form_tool_chmhhc shows: first-level
         ''' folders holding .htm pages, their subfolders, the pages in them. Pages are named by full
-        ''' path, or relative to pn when sb is set (the resources carry the subfolder names).
+        ''' path, or relative to pn when relative is set (the resources carry the subfolder names).
         ''' </summary>
-        Public Sub mhhc(ByVal pn As String, ByVal en As Encoding, ByVal sb As Boolean)
+        Public Sub mhhc(ByVal pn As String, ByVal en As Encoding, ByVal relative As Boolean)
             Dim hhc As New StringBuilder
             hhc.AppendLine("<!DOCTYPE HTML PUBLIC ""-//IETF//DTD HTML//EN"">")
             hhc.AppendLine("<HTML>")
@@ -63,7 +63,7 @@ Namespace Global.ExeNeaverRun.ClassLibrary
                     hhc.AppendLine("<UL>")
                     For Each mf As String In sorted(Directory.GetFiles(mdf, "*.htm", SearchOption.AllDirectories))
                         Dim local As String = mf
-                        If sb Then local = mf.Substring(pn.TrimEnd(Path.DirectorySeparatorChar).Length + 1)
+                        If relative Then local = mf.Substring(pn.TrimEnd(Path.DirectorySeparatorChar).Length + 1)
                         hhc.AppendLine(sitemap(Path.GetFileNameWithoutExtension(mf), local))
                     Next
                     hhc.AppendLine("</UL>")

@@ -21,7 +21,7 @@ Public Class form_process_byfile
             lv.Items.Clear()
             Do Until EOF(l)
                 Dim instring As Integer
-                Dim extilename As String
+                Dim extension As String
                 ' Input reads one comma- or line-delimited field, so a comma ends the field.
                 Input(l, line)
                 instring = InStr(line, "|")
@@ -29,8 +29,8 @@ Public Class form_process_byfile
                 ' extension; "notepad.exe|文本编辑器" has "|" at 12, giving Mid(line, 8, 4) = ".exe".
                 ' The match is case-sensitive, so ".EXE" lines are skipped.
                 If instring > 4 Then
-                    extilename = Mid(line, instring - 4, 4)
-                    If extilename = ".exe" Then
+                    extension = Mid(line, instring - 4, 4)
+                    If extension = ".exe" Then
                         lvitem = lv.Items.Add(Mid(line, 1, instring - 1).Trim)
                         lvitem.SubItems.Add(Mid(line, instring + 1, Len(line) - instring).Trim)
                     End If

@@ -13,7 +13,7 @@ Public Class form_server_parent
         Next
     End Sub
 
-    Public Sub list_svrclilditem(ByVal displayname As String)
+    Public Sub list_svrchilditem(ByVal displayname As String)
         Dim svr As New Clservers
         Dim name As String = svr.findservice(displayname)
         Me.Text = "依赖此服务的服务 - " & displayname

@@ -4,7 +4,7 @@ Public Class form_tool_chmhhc
 
     Private cen As Encoding = Encoding.Default
     Private pn As String
-    Private sb As Boolean = False
+    Private relative As Boolean = False
 
     '列出编码方式
     Sub list_encoding()
@@ -56,7 +56,7 @@ Public Class form_tool_chmhhc
         Dim clt As New cltool
         Try
             If pn = "" Then MsgBox("你还没有选择制作目录文件的文件夹") : Exit Sub
-            clt.mhhc(pn, cen, sb)
+            clt.mhhc(pn, cen, relative)
         Catch ex As Exception
             MsgBox(ex.Message.ToString)
         End Try
@@ -100,8 +100,8 @@ Public Class form_tool_chmhhc
 
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
         MsgBox("确定你的资源名称和所选文件夹的子名称相同")
-        ' Once set, sb stays True for the life of this form; nothing here clears it.
-        sb = True
+        ' Once set, relative stays True for the life of this form; nothing here clears it.
+        relative = True
     End Sub
 
     Private Sub form_tool_chmhhc_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -88,7 +88,7 @@ Public Class form_tool_chmhtm
     Dim pn As String = "" '文件夹目录
     Dim title As String = ""
     Dim cen As Encoding = Encoding.Default
-    Dim lvb As Boolean = False
+    Dim lvsettings As Boolean = False
     Dim strext As String = "" '扩展名列表的字符串
     Private Sub ToolStripButton1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         Dim tl As New cltool
@@ -98,9 +98,9 @@ Public Class form_tool_chmhtm
             End If
             ' Switches the list to the settings layout once, before the first settings row is
             ' added.
-            If lvb = False Then
+            If lvsettings = False Then
                 Call initlv()
-                lvb = True
+                lvsettings = True
             End If
             pn = FBD.SelectedPath
             If Lv.Items("name") Is Nothing Then
@@ -157,9 +157,9 @@ Public Class form_tool_chmhtm
     End Sub
     Private Sub 开始处ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 开始处ToolStripMenuItem.Click
         Try
-            If lvb = False Then
+            If lvsettings = False Then
                 Call initlv()
-                lvb = True
+                lvsettings = True
             End If
             Dim code As String = InputBox("请输入要在页首处添加的代码：")
             ' Empty input, which is also what Cancel gives, leaves the code and its row as they were.
@@ -179,9 +179,9 @@ Public Class form_tool_chmhtm
     End Sub
     Private Sub 结尾处ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 结尾处ToolStripMenuItem.Click
         Try
-            If lvb = False Then
+            If lvsettings = False Then
                 Call initlv()
-                lvb = True
+                lvsettings = True
             End If
             Dim code As String = InputBox("请输入要在页尾处添加的代码:")
             If code = "" Then
@@ -200,9 +200,9 @@ Public Class form_tool_chmhtm
     End Sub
     Private Sub 插入网页ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 插入网页ToolStripMenuItem.Click
         Try
-            If lvb = False Then
+            If lvsettings = False Then
                 Call initlv()
-                lvb = True
+                lvsettings = True
             End If
             Dim page As String = InputBox("请输入要在首页处显示的网页:" + vbCrLf _
             + "(注:网页显示的高度为20%,宽度为100%,frame 框架)")
@@ -222,9 +222,9 @@ Public Class form_tool_chmhtm
     End Sub
     Private Sub 插入网页在ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 插入网页在ToolStripMenuItem.Click
         Try
-            If lvb = False Then
+            If lvsettings = False Then
                 Call initlv()
-                lvb = True
+                lvsettings = True
             End If
             Dim page As String = InputBox("请输入要在首尾处显示的网页:" + vbCrLf _
             + "(注:网页显示的高度为15%,宽度为100%,frame 框架)")
@@ -254,7 +254,7 @@ Public Class form_tool_chmhtm
             ' This replaces the settings rows with result rows. The settings stay in the fields,
             ' so running again uses the same values, and the next setting switches the list back.
             ' The tool bar waits until the run ends.
-            lvb = False
+            lvsettings = False
             ToolStrip1.Enabled = False
             Lv.Columns.Clear()
             Lv.Columns.Add("文件路径", 500)
@@ -319,9 +319,9 @@ Public Class form_tool_chmhtm
 
     Private Sub 标题ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 标题ToolStripMenuItem.Click
         Try
-            If lvb = False Then
+            If lvsettings = False Then
                 Call initlv()
-                lvb = True
+                lvsettings = True
             End If
             Dim text As String = InputBox("请输入要设置的标题:" + vbCrLf)
             If text = "" Then

@@ -27,11 +27,11 @@ Partial Public Class valreno
     End Sub
     Private Sub ToolStripMenuItem58_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem58.Click, ToolStripMenuItem70.Click
         ''进程打开文件所在位置
-        Dim pc As New clProject
+        Dim xproject As New clProject
 
         Try
             ' Column 5 holds the executable path in the process view.
-            pc.showfilepath(lvproc.FocusedItem.SubItems(5).Text)
+            xproject.showfilepath(lvproc.FocusedItem.SubItems(5).Text)
         Catch ex As Exception
 
         End Try
@@ -39,12 +39,12 @@ Partial Public Class valreno
     End Sub
     Private Sub ToolStripMenuItem59_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem59.Click, ToolStripMenuItem71.Click
         ''禁止进程
-        Dim er As New ExeNeaverRun.neaverrun
+        Dim nr As New ExeNeaverRun.neaverrun
         Try
             Process.EnterDebugMode()
             ' The program is added to the block list before it is killed, so the block stays
             ' recorded even if Kill throws; the error is then shown.
-            er.addstopexerun(lvproc.FocusedItem.Text & ".exe")
+            nr.addstopexerun(lvproc.FocusedItem.Text & ".exe")
             Dim ppro As Process = Process.GetProcessById(lvproc.FocusedItem.SubItems(1).Text)
             ppro.Kill()
             lvproc.FocusedItem.Remove()
@@ -120,7 +120,7 @@ Partial Public Class valreno
             ifproc = False
             ' The module view also reuses lvproc, with the module path in column 4.
             pcs.mListView = lvproc
-            pcs.list_moudle(proid)
+            pcs.list_module(proid)
         Catch ex As Exception
 
 
@@ -149,7 +149,7 @@ Partial Public Class valreno
             End If
             Dim pfilepath As String = SFD.FileName
             ''save txt file
-            xproject.saveetextfile(lvproc, pfilepath)
+            xproject.savetextfile(lvproc, pfilepath)
         Catch ex As Exception
 
         End Try
@@ -166,7 +166,7 @@ Partial Public Class valreno
             End If
             Dim pfilepath As String = SFD.FileName
             ''save txt file
-            xproject.saveetextfile(lvproc, pfilepath)
+            xproject.savetextfile(lvproc, pfilepath)
         Catch ex As Exception
 
         End Try
@@ -179,7 +179,7 @@ Partial Public Class valreno
             ' In the module view column 4 holds the library path. In the process view the same
             ' column holds the priority, so the view decides what is read here.
             Dim dllpath As String = lvproc.FocusedItem.SubItems(4).Text
-            xproject.moudle_unregedit(dllpath)
+            xproject.module_unregedit(dllpath)
         Catch ex As Exception
 
         End Try
@@ -196,7 +196,7 @@ Partial Public Class valreno
                 Return
             End If
             Dim dllpath As String = OFD.FileName
-            xproject.moudle_regedit(dllpath)
+            xproject.module_regedit(dllpath)
         Catch ex As Exception
 
         End Try
@@ -493,11 +493,11 @@ Partial Public Class valreno
     End Sub
 
     Private Sub 浏览文件ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 浏览文件ToolStripMenuItem.Click, ToolStripMenuItem77.Click
-        Dim pc As New clProject
+        Dim xproject As New clProject
 
         Try
             ' Column 3 of lvwin holds the file path for the selected entry.
-            pc.showfilepath(lvwin.FocusedItem.SubItems(3).Text)
+            xproject.showfilepath(lvwin.FocusedItem.SubItems(3).Text)
         Catch ex As Exception
 
         End Try
@@ -520,7 +520,7 @@ Partial Public Class valreno
     Private Sub 依赖此服务的服务ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 依赖此服务的服务ToolStripMenuItem.Click, ToolStripMenuItem85.Click
         Dim xfserver As New form_server_parent
         Try
-            xfserver.list_svrclilditem(lvsvr.FocusedItem.Text)
+            xfserver.list_svrchilditem(lvsvr.FocusedItem.Text)
             xfserver.Show()
         Catch ex As Exception
 

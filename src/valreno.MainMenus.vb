@@ -11,7 +11,7 @@ Partial Public Class valreno
 
 
     Private Sub 保存选中项ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 保存选中项ToolStripMenuItem.Click
-        Dim lv As New clProject
+        Dim xproject As New clProject
         Dim m As ListViewItem
         Dim iFile As Integer
         Dim filepathname As String
@@ -46,12 +46,12 @@ Partial Public Class valreno
     End Sub
 
     Private Sub ToolStripButton24_ButtonClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton24.ButtonClick
-        Dim lv As New clProject
+        Dim xproject As New clProject
         Try
             SFD.Filter = "*.text|*.text|*.txt|*.txt"
             If SFD.ShowDialog = Windows.Forms.DialogResult.Cancel Then Exit Sub
             Dim path As String = SFD.FileName
-            lv.saveetextfile(lvsvr, path)
+            xproject.savetextfile(lvsvr, path)
         Catch ex As Exception
 
         End Try
@@ -67,20 +67,20 @@ Partial Public Class valreno
     End Sub
 
     Private Sub 浏览文件ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 浏览文件ToolStripMenuItem1.Click
-        Dim lv As New clProject
+        Dim xproject As New clProject
         Try
             ' Column 4 of the process list holds the file path. With no focused row nothing
             ' happens.
-            lv.showfilepath(lvproc.FocusedItem.SubItems(4).Text)
+            xproject.showfilepath(lvproc.FocusedItem.SubItems(4).Text)
         Catch ex As Exception
         End Try
 
     End Sub
 
     Private Sub 文件属性ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 文件属性ToolStripMenuItem.Click
-        Dim lvp As New clProject
+        Dim xproject As New clProject
         Try
-            lvp.filepage(lvproc.FocusedItem.SubItems(4).Text)
+            xproject.filepage(lvproc.FocusedItem.SubItems(4).Text)
         Catch ex As Exception
 
         End Try
@@ -88,37 +88,37 @@ Partial Public Class valreno
     End Sub
 
     Private Sub 从文件优化ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 从文件优化ToolStripMenuItem.Click
-        Dim lvpath As String
-        Dim lvfilename As String
-        Dim open As New ExeNeaverRun.neaverrun
+        Dim exepath As String
+        Dim exename As String
+        Dim nr As New ExeNeaverRun.neaverrun
         Try
             OFD.FileName = ""
             OFD.Filter = "*.exe|*.exe"
             If OFD.ShowDialog = Windows.Forms.DialogResult.Cancel Then Exit Sub
-            lvpath = OFD.FileName
-            lvfilename = Path.GetFileName(lvpath)
+            exepath = OFD.FileName
+            exename = Path.GetFileName(exepath)
             ' Cancel leaves the program off the block list; only the file name is shown and passed
             ' on, not its folder.
-            If MsgBox("确实要阻止此程序(" & CStr(lvfilename) & ")的运行吗?", MsgBoxStyle.OkCancel) = MsgBoxResult.Cancel Then Exit Sub
-            open.addstopexerun((lvfilename))
+            If MsgBox("确实要阻止此程序(" & CStr(exename) & ")的运行吗?", MsgBoxStyle.OkCancel) = MsgBoxResult.Cancel Then Exit Sub
+            nr.addstopexerun((exename))
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
     End Sub
 
     Private Sub ToolStripMenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem9.Click
-        Dim lvs As New clShutdown
+        Dim xshutdown As New clShutdown
         Try
-            lvs.simshutdown(clShutdown.EnumExitwindowsFlags.EWX_POWEROFF)
+            xshutdown.simshutdown(clShutdown.EnumExitwindowsFlags.EWX_POWEROFF)
         Catch ex As Exception
         End Try
 
     End Sub
 
     Private Sub ToolStripMenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem10.Click
-        Dim lvs As New clShutdown
+        Dim xshutdown As New clShutdown
         Try
-            lvs.simshutdown(clShutdown.EnumExitwindowsFlags.EWX_REBOOT)
+            xshutdown.simshutdown(clShutdown.EnumExitwindowsFlags.EWX_REBOOT)
         Catch ex As Exception
 
         End Try
@@ -126,9 +126,9 @@ Partial Public Class valreno
     End Sub
 
     Private Sub ToolStripMenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem11.Click
-        Dim lvs As New clShutdown
+        Dim xshutdown As New clShutdown
         Try
-            lvs.simshutdown(clShutdown.EnumExitwindowsFlags.EWX_FORCE)
+            xshutdown.simshutdown(clShutdown.EnumExitwindowsFlags.EWX_FORCE)
         Catch ex As Exception
 
         End Try
@@ -136,20 +136,20 @@ Partial Public Class valreno
     End Sub
 
     Private Sub ToolStripMenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem12.Click
-        Dim lvs As New clShutdown
+        Dim xshutdown As New clShutdown
 
         Try
-            lvs.TurboShutdown(clShutdown.EnumNtShutdownSystem.POWEROFF)
+            xshutdown.TurboShutdown(clShutdown.EnumNtShutdownSystem.POWEROFF)
         Catch ex As Exception
 
         End Try
     End Sub
 
     Private Sub ToolStripMenuItem13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem13.Click
-        Dim lvs As New clShutdown
+        Dim xshutdown As New clShutdown
 
         Try
-            lvs.TurboShutdown(clShutdown.EnumNtShutdownSystem.RESTART)
+            xshutdown.TurboShutdown(clShutdown.EnumNtShutdownSystem.RESTART)
         Catch ex As Exception
 
         End Try
@@ -191,18 +191,18 @@ Partial Public Class valreno
     End Sub
 
     Private Sub 打开系统编辑器ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 打开系统编辑器ToolStripMenuItem1.Click
-        Dim lvp As New clProject
+        Dim xproject As New clProject
         Try
-            lvp.runfile_sysedit()
+            xproject.runfile_sysedit()
         Catch ex As Exception
 
         End Try
     End Sub
 
     Private Sub 打开系统配置程序ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 打开系统配置程序ToolStripMenuItem1.Click
-        Dim lvp As New clProject
+        Dim xproject As New clProject
         Try
-            lvp.runfiel_msconfig()
+            xproject.runfile_msconfig()
         Catch ex As Exception
 
         End Try
@@ -269,13 +269,13 @@ Partial Public Class valreno
     End Sub
 
     Private Sub 删除ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 删除ToolStripMenuItem.Click
-        Dim lv As New clProject
+        Dim xproject As New clProject
 
         Try
             OFD.Filter = "*.*|*.*"
             If OFD.ShowDialog = Windows.Forms.DialogResult.Cancel Then Exit Sub
             Dim path As String = OFD.FileName
-            lv.file_delete(path)
+            xproject.file_delete(path)
         Catch ex As Exception
 
         End Try

@@ -217,8 +217,8 @@ Partial Public Class valreno
     Private Sub 设备驱动ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 设备驱动ToolStripMenuItem.Click
         On Error Resume Next
         Dim valreno_servers As New Clservers
-        ' Drivers fill the list through initdevicview, while services use initprocview.
-        valreno_servers.initdevicview = lvsvr
+        ' Drivers fill the list through initdeviceview, while services use initprocview.
+        valreno_servers.initdeviceview = lvsvr
         valreno_servers.list_DevicesServers(True)
     End Sub
 
@@ -438,7 +438,7 @@ Partial Public Class valreno
             If SFD.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
             Dim strSFD As String = SFD.FileName
             ' The whole autorun list is written to the chosen file.
-            valreno_pro.saveetextfile(lv_autorun, strSFD)
+            valreno_pro.savetextfile(lv_autorun, strSFD)
 
         Catch ex As Exception
 
@@ -592,7 +592,7 @@ Partial Public Class valreno
 
             If SFD.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
             Dim strSFD As String = SFD.FileName
-            valreno_pro.saveetextfile(lv_autorun, strSFD)
+            valreno_pro.savetextfile(lv_autorun, strSFD)
 
         Catch ex As Exception
 
@@ -656,7 +656,7 @@ Partial Public Class valreno
             ' The flag is cleared because lvproc is about to be filled with modules.
             ifproc = False
             valreno_pro.mListView = lvproc
-            valreno_pro.list_moudle(proid)
+            valreno_pro.list_module(proid)
         Catch ex As Exception
 
         End Try
