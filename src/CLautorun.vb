@@ -171,7 +171,7 @@ Public Class CLautorun
                         ' value name and value. For HKEY_LOCAL_MACHINE (18),
                         ' ...\CurrentVersion\Run (45), value name "A" (1) and value "c:\a.exe"
                         ' (8), the header is "018045001008".
-                        li.Tag = Me.mformat(Len(t.head.ToString())) + Me.mformat(Len(t.path.ToString())) + Me.mformat(Len(s)) + Me.mformat(Len(value.ToString())) + t.head.ToString + t.path.ToString + s.ToString() + value.ToString()
+                        li.Tag = Me.mformat(Len(t.head.ToString())) + Me.mformat(Len(t.path)) + Me.mformat(Len(s)) + Me.mformat(Len(value)) + t.head.ToString + t.path + s + value
                         With li.SubItems
                             .Add(value)
                             .Add(Me.file_info(value))
@@ -183,7 +183,7 @@ Public Class CLautorun
                 End If
             Next
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -205,7 +205,7 @@ Public Class CLautorun
                     If s = Nothing Then Continue For
                     li = lv.Items.Add(t.name, 2)
                     li.Checked = True
-                    li.Tag = Me.mformat(Len(t.head.ToString())) + Me.mformat(Len(t.path.ToString())) + Me.mformat(Len(t.name)) + Me.mformat(Len(s.ToString())) + t.head.ToString + t.path.ToString + t.name.ToString() + s.ToString()
+                    li.Tag = Me.mformat(Len(t.head.ToString())) + Me.mformat(Len(t.path)) + Me.mformat(Len(t.name)) + Me.mformat(Len(s)) + t.head.ToString + t.path + t.name + s
                     With li.SubItems
                         .Add(s)
                         .Add(Me.file_info(s))
@@ -216,7 +216,7 @@ Public Class CLautorun
 
             Next
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -240,7 +240,7 @@ Public Class CLautorun
                     ' The default value of InProcServer32 holds the DLL path.
                     Dim FileName As String = rk2.GetValue("")
                     rk2.Close()
-                    li.Tag = Me.mformat(Len(t.head.ToString())) + Me.mformat(Len(t.path.ToString())) + Me.mformat(Len(guid)) + Me.mformat(Len(DLLName.ToString())) + t.head.ToString + t.path.ToString + guid.ToString + DLLName.ToString()
+                    li.Tag = Me.mformat(Len(t.head.ToString())) + Me.mformat(Len(t.path)) + Me.mformat(Len(guid)) + Me.mformat(Len(DLLName)) + t.head.ToString + t.path + guid + DLLName
                     Dim fileinfo As String
                     Dim filecompany As String
                     With li.SubItems
@@ -256,7 +256,7 @@ Public Class CLautorun
                 rk.Close()
             Next
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         Finally
         End Try
 
@@ -289,8 +289,8 @@ Public Class CLautorun
                     li.Checked = True
                     ' The Tag path includes the component subkey, so it points at the key that
                     ' holds stubpath.
-                    Dim path As String = key_subclass.path.ToString + "\".ToString + guid.ToString
-                    li.Tag = Me.mformat(Len(key_subclass.head.ToString())) + Me.mformat(Len(path)) + Me.mformat(Len("stubpath")) + Me.mformat(Len(stubpath.ToString())) + key_subclass.head.ToString + path + "stubpath" + stubpath.ToString()
+                    Dim path As String = key_subclass.path + "\" + guid
+                    li.Tag = Me.mformat(Len(key_subclass.head.ToString())) + Me.mformat(Len(path)) + Me.mformat(Len("stubpath")) + Me.mformat(Len(stubpath)) + key_subclass.head.ToString + path + "stubpath" + stubpath
                     With li.SubItems
                         .Add(Me.getpathfromstring(stubpath))
                         .Add(Me.file_info(Me.getpathfromstring(stubpath)))
@@ -323,7 +323,7 @@ Public Class CLautorun
                 If rk2 Is Nothing Then filename = "" Else filename = rk2.GetValue("") : rk2.Close()
                 Dim li As ListViewItem = lv.Items.Add(guid)        '添加主列
                 li.Checked = True
-                li.Tag = Me.mformat(Len(key_valueclass.head.ToString())) + Me.mformat(Len(key_valueclass.path.ToString())) + Me.mformat(Len(guid)) + Me.mformat(Len(defaultvalue.ToString())) + key_valueclass.head.ToString + key_valueclass.path.ToString + guid + defaultvalue.ToString
+                li.Tag = Me.mformat(Len(key_valueclass.head.ToString())) + Me.mformat(Len(key_valueclass.path)) + Me.mformat(Len(guid)) + Me.mformat(Len(defaultvalue)) + key_valueclass.head.ToString + key_valueclass.path + guid + defaultvalue
                 With li.SubItems
                     .Add(filename)
                     .Add(Me.file_info(filename))
@@ -359,7 +359,7 @@ Public Class CLautorun
                 If value IsNot Nothing Then
                     Dim li As ListViewItem = lv.Items.Add(s)
                     li.Checked = True
-                    li.Tag = Me.mformat(Len(key_av.head.ToString())) + Me.mformat(Len(key_av.path.ToString + "\" + s)) + Me.mformat(Len("debugger")) + Me.mformat(Len(value.ToString())) + key_av.head.ToString + key_av.path.ToString + "\" + s + "debugger" + value.ToString()
+                    li.Tag = Me.mformat(Len(key_av.head.ToString())) + Me.mformat(Len(key_av.path + "\" + s)) + Me.mformat(Len("debugger")) + Me.mformat(Len(value)) + key_av.head.ToString + key_av.path + "\" + s + "debugger" + value
                     With li.SubItems
                         .Add(value)
                         ' The highlight depends only on whether the debugger target resolves to an
@@ -377,7 +377,7 @@ Public Class CLautorun
             Next
             rk.Close()
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         Finally
             If rk_sub IsNot Nothing Then rk_sub.Close()
         End Try
@@ -399,7 +399,7 @@ Public Class CLautorun
                 Return "文件不存在"
             End If
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
             Return ""
         End Try
 
@@ -414,7 +414,7 @@ Public Class CLautorun
                 Return ""
             End If
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
             Return ""
         End Try
 
@@ -451,7 +451,7 @@ Public Class CLautorun
             End If
             Return strpath
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
             Return ""
         End Try
 
@@ -463,9 +463,7 @@ Public Class CLautorun
     ''' </summary>
     Private Function mformat(ByVal value As Long) As String
         Try
-            Dim strOut As String
-            strOut = Format(value, "000")
-            Return strOut
+            Return Format(value, "000")
         Catch ex As Exception
             MsgBox("字符长度太短")
             Return "000"

@@ -5,7 +5,6 @@ Public Class clProcess
     Dim plvproc As ListView = Nothing
     Dim plvmodule As ListView = Nothing
     Dim plvthread As ListView = Nothing
-    Dim lv As ListView
 #Region "线程Api函数"
     Const READ_CONTROL As Integer = 131072 '&H20000
     Const STANDARD_RIGHTS_ALL As Integer = 2031616 ' &H1F0000
@@ -154,7 +153,7 @@ Public Class clProcess
                     '加载时内存
                     .Add(mformat(subprm.ModuleMemorySize))
                     '加载地址
-                    .Add(Hex(subprm.EntryPointAddress.ToInt64()).ToString())
+                    .Add(Hex(subprm.EntryPointAddress.ToInt64()))
                     '进程描述
                     .Add(subprm.FileVersionInfo.FileDescription)
                     ''路径
@@ -182,7 +181,7 @@ Public Class clProcess
                 Dim tathitem As ListViewItem = plvthread.Items.Add(SubProc.Id.ToString)
                 With tathitem.SubItems
                     '线程地址
-                    .Add(Hex(SubProc.StartAddress.ToInt64).ToString())
+                    .Add(Hex(SubProc.StartAddress.ToInt64))
                     ' A denied start time writes "null" in its column alone, as in List_process.
                     Try
                         '线程启动时间
@@ -252,7 +251,7 @@ Public Class clProcess
 
                     Try
                         '文件主模块路径
-                        .Add(mytemproc.MainModule.FileName.ToString)
+                        .Add(mytemproc.MainModule.FileName)
                     Catch ex As Exception
                         .Add("null")
                     End Try
@@ -270,13 +269,12 @@ Public Class clProcess
         Process.LeaveDebugMode()
     End Sub
     Private Function mformat(ByVal value As Long) As String
-        Dim cvalue As String = ""
         Try
             ' Bytes become kilobytes with thousands separators, for example 5242880 gives "5,120
             ' K". A result that rounds to zero prints no digits, only " K".
             Return Format(value / 1024, "#,###") + " K"
         Catch ex As Exception
-            Return cvalue
+            Return ""
         End Try
     End Function
     Public Function Thread_Suspend(ByVal T_ID As Int32) As Boolean

@@ -119,7 +119,7 @@ Public Class clProject
                 .SetValue("LastKey", "我的电脑\" & regpath)
                 .Close()
             End With
-            Dim retval As Short = ShellExecute(0&, "open", "regedit.exe", "", "", SW_SHOWNORMAL)
+            ShellExecute(0&, "open", "regedit.exe", "", "", SW_SHOWNORMAL)
             Return True
         Catch ex As Exception
             MsgBox(ex.Message & vbCrLf & ex.Source & "请检查你是否有足够的权限")
@@ -154,7 +154,7 @@ Public Class clProject
             Dim run_path As String = "regedit /E " & """" & name & """" & " " & """" & Replace(regpath, """", "") & """"
             Shell(run_path, AppWinStyle.MinimizedFocus)
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -236,7 +236,7 @@ Public Class clProject
                 Print(num, vbCrLf)
             Next
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
         '关闭文件
         FileClose(num)
@@ -303,7 +303,7 @@ Public Class clProject
             Print(num, filename)
             Print(num, vbCrLf)
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
         '关闭文件
         FileClose(num)
@@ -414,7 +414,7 @@ Public Class clProject
             regmine.SetValue(Now.ToString, keystr)
             regmine.Close()
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -477,9 +477,9 @@ Public Class clProject
                     ' An entry that fails to decode has no head, and the error stops the loop, so
                     ' later backups are not listed.
                     .Add(backstring.head.ToString)
-                    .Add(backstring.path.ToString)
-                    .Add(backstring.name.ToString)
-                    .Add(backstring.value.ToString)
+                    .Add(backstring.path)
+                    .Add(backstring.name)
+                    .Add(backstring.value)
                 End With
             Next
             regedt.Close()

@@ -1,10 +1,9 @@
 Public Class form_process_backrun
-    Dim key_av As clProject.type_reg
     Private Sub form_process_backrun_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Call fresh()
     End Sub
     Public Sub fresh()
-        Dim aradd As New ArrayList
+        Dim aradd As ArrayList
         Dim exeer As New ExeNeaverRun.neaverrun()
         Try
             ' Cleared before fetching, so a failed read leaves the list empty.
@@ -14,7 +13,7 @@ Public Class form_process_backrun
                 lv_process_back.Items.Add(aradd(i).ToString())
             Next
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -74,7 +73,7 @@ Public Class form_process_backrun
             wr = Nothing
         Catch ex As Exception
             If wr IsNot Nothing Then wr.Dispose()
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
     End Sub
 End Class

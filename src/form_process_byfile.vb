@@ -37,7 +37,7 @@ Public Class form_process_byfile
                 End If
             Loop
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
         FileClose(l)
     End Sub
@@ -88,7 +88,7 @@ Public Class form_process_byfile
                 nr.addstopexerun(lvitem.Text)
             Next
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
 
     End Sub

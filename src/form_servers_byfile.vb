@@ -40,7 +40,6 @@ Public Class form_servers_byfile
             FileOpen(i, fs, OpenMode.Input)
             Dim x As String = ""
             Dim xi As Integer
-            Dim lvn As ListViewItem
             lv.Items.Clear()
             Do While Not EOF(i)
                 ' Input reads comma-delimited fields, so one line holding "a,b" gives two entries.
@@ -49,7 +48,7 @@ Public Class form_servers_byfile
                 ' The length is checked before trimming: "a" (length 1) is skipped, while " a"
                 ' (length 2) is added as "a".
                 If xi > 1 Then
-                    lvn = lv.Items.Add(Mid(x, 1, xi).Trim)
+                    lv.Items.Add(x.Trim)
                 End If
             Loop
         Catch ex As Exception

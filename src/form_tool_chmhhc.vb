@@ -31,9 +31,7 @@ Public Class form_tool_chmhhc
                 ' The first encoding whose display name matches wins; typed text that matches none
                 ' falls back to Encoding.Default below.
                 If dn = ei.DisplayName Then
-                    Dim ce As Encoding = Encoding.GetEncoding(ei.Name)
-                    getencoding = ce
-                    Exit Function
+                    Return Encoding.GetEncoding(ei.Name)
                 End If
             Next
             Return Encoding.Default
@@ -58,7 +56,7 @@ Public Class form_tool_chmhhc
             If pn = "" Then MsgBox("你还没有选择制作目录文件的文件夹") : Exit Sub
             clt.mhhc(pn, cen, relative)
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -94,7 +92,7 @@ Public Class form_tool_chmhhc
                 End If
             Next
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
     End Sub
 

@@ -26,11 +26,9 @@ Public Class form_tool_chmhtm
                 Return
             End If
             Dim strname As String
-            Dim stext As String
             ' Only the extension of each chosen file is kept, never the file itself.
             For Each strname In OFD.FileNames
-                stext = Path.GetExtension(strname)
-                Call addext(stext)
+                Call addext(Path.GetExtension(strname))
             Next
         Catch ex As Exception
 
@@ -91,7 +89,6 @@ Public Class form_tool_chmhtm
     Dim lvsettings As Boolean = False
     Dim strext As String = "" '扩展名列表的字符串
     Private Sub ToolStripButton1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
-        Dim tl As New cltool
         Try
             If FBD.ShowDialog() = DialogResult.Cancel Then
                 Return
@@ -288,7 +285,7 @@ Public Class form_tool_chmhtm
                 Next
             Next
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         Finally
             ToolStrip1.Enabled = True
         End Try

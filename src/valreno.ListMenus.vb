@@ -16,8 +16,7 @@ Partial Public Class valreno
             ' not only one.
             Dim pc As Process = Process.GetProcessById(Val(lvproc.FocusedItem.SubItems(1).Text))
             For Each pcth As ProcessThread In pc.Threads
-                If Not pcs.Thread_Resume(pcth.Id) Then
-                End If
+                pcs.Thread_Resume(pcth.Id)
             Next
             Process.LeaveDebugMode()
         Catch ex As Exception
@@ -52,7 +51,7 @@ Partial Public Class valreno
             If lvproc.FocusedItem IsNot Nothing Then lvproc.Items.Item(lvproc.FocusedItem.Index).Selected = True
             Process.LeaveDebugMode()
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
       
         
@@ -147,9 +146,8 @@ Partial Public Class valreno
             If SFD.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                 Return
             End If
-            Dim pfilepath As String = SFD.FileName
             ''save txt file
-            xproject.savetextfile(lvproc, pfilepath)
+            xproject.savetextfile(lvproc, SFD.FileName)
         Catch ex As Exception
 
         End Try
@@ -164,9 +162,8 @@ Partial Public Class valreno
             If SFD.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                 Return
             End If
-            Dim pfilepath As String = SFD.FileName
             ''save txt file
-            xproject.savetextfile(lvproc, pfilepath)
+            xproject.savetextfile(lvproc, SFD.FileName)
         Catch ex As Exception
 
         End Try

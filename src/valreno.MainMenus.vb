@@ -11,7 +11,6 @@ Partial Public Class valreno
 
 
     Private Sub 保存选中项ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 保存选中项ToolStripMenuItem.Click
-        Dim xproject As New clProject
         Dim m As ListViewItem
         Dim iFile As Integer
         Dim filepathname As String
@@ -50,8 +49,7 @@ Partial Public Class valreno
         Try
             SFD.Filter = "*.text|*.text|*.txt|*.txt"
             If SFD.ShowDialog = Windows.Forms.DialogResult.Cancel Then Exit Sub
-            Dim path As String = SFD.FileName
-            xproject.savetextfile(lvsvr, path)
+            xproject.savetextfile(lvsvr, SFD.FileName)
         Catch ex As Exception
 
         End Try
@@ -99,8 +97,8 @@ Partial Public Class valreno
             exename = Path.GetFileName(exepath)
             ' Cancel leaves the program off the block list; only the file name is shown and passed
             ' on, not its folder.
-            If MsgBox("确实要阻止此程序(" & CStr(exename) & ")的运行吗?", MsgBoxStyle.OkCancel) = MsgBoxResult.Cancel Then Exit Sub
-            nr.addstopexerun((exename))
+            If MsgBox("确实要阻止此程序(" & exename & ")的运行吗?", MsgBoxStyle.OkCancel) = MsgBoxResult.Cancel Then Exit Sub
+            nr.addstopexerun(exename)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -209,13 +207,11 @@ Partial Public Class valreno
     End Sub
 
     Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
-        Dim sPath As String
         Try
             OFD.Filter = "*.exe|*.exe"
             OFD.FileName = ""
             If OFD.ShowDialog = Windows.Forms.DialogResult.Cancel Then Exit Sub
-            sPath = OFD.FileName
-            Shell(sPath)
+            Shell(OFD.FileName)
         Catch ex As Exception
 
         End Try
@@ -274,8 +270,7 @@ Partial Public Class valreno
         Try
             OFD.Filter = "*.*|*.*"
             If OFD.ShowDialog = Windows.Forms.DialogResult.Cancel Then Exit Sub
-            Dim path As String = OFD.FileName
-            xproject.file_delete(path)
+            xproject.file_delete(OFD.FileName)
         Catch ex As Exception
 
         End Try

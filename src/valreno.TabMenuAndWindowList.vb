@@ -84,7 +84,7 @@ Partial Public Class valreno
             ' As in the visible and hidden handlers, an error is shown in a message box.
             clw.listmainwin()
         Catch ex As Exception
-            MsgBox(ex.Message.ToString())
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -97,10 +97,8 @@ Partial Public Class valreno
             ' same method.
             clw.List_ActiveAllWindows(1)
         Catch ex As Exception
-            MsgBox(ex.Message.ToString())
+            MsgBox(ex.Message)
         End Try
-        ' This only clears the local reference to clw.
-        clw = Nothing
     End Sub
 
     Private Sub 显示隐藏窗口ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 显示隐藏窗口ToolStripMenuItem.Click
@@ -109,7 +107,7 @@ Partial Public Class valreno
             clw.listview = lvwin
             clw.List_ActiveAllWindows(2)
         Catch ex As Exception
-            MsgBox(ex.Message.ToString())
+            MsgBox(ex.Message)
         End Try
     End Sub
 

@@ -11,8 +11,6 @@ Imports ExeNeaverRun
 Partial Public Class valreno
     Inherits System.Windows.Forms.Form
 
-    Private n As Boolean
-
 #Region "显示所有窗口"
 
     Private Sub 显示所有窗口ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 显示所有窗口ToolStripMenuItem.Click
@@ -23,7 +21,7 @@ Partial Public Class valreno
             valreno_win.List_ActiveAllWindows(3)
 
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -45,7 +43,7 @@ Partial Public Class valreno
             valreno_win.SetWindowPosmenu(Val(lvwin.FocusedItem.SubItems(1).Text), Clwin.enumwindpose.HWND_TOPMOST)
 
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -56,7 +54,7 @@ Partial Public Class valreno
             valreno_win.SetWindowPosmenu(Val(lvwin.FocusedItem.SubItems(1).Text), Clwin.enumwindpose.HWND_NOTOPMOST)
 
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -67,7 +65,7 @@ Partial Public Class valreno
             valreno_win.SetWindowPosmenu(Val(lvwin.FocusedItem.SubItems(1).Text), Clwin.enumwindpose.HWND_TOP)
 
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -78,7 +76,7 @@ Partial Public Class valreno
             valreno_win.SetWindowPosmenu(Val(lvwin.FocusedItem.SubItems(1).Text), Clwin.enumwindpose.HWND_BOTTOM)
 
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -92,7 +90,7 @@ Partial Public Class valreno
             valreno_win.SetWindowPosmenu(Val(lvwin.FocusedItem.SubItems(1).Text), Clwin.enumwindpose.HWND_TOPMOST)
 
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -106,7 +104,7 @@ Partial Public Class valreno
             valreno_win.SetWindowPlacementmenu(Val(lvwin.FocusedItem.SubItems(1).Text), Clwin.enumplacement.SW_MAXIMIZE)
 
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -119,7 +117,7 @@ Partial Public Class valreno
             valreno_win.SetWindowPlacementmenu(Val(lvwin.FocusedItem.SubItems(1).Text), Clwin.enumplacement.SW_MINIMIZE)
 
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -132,7 +130,7 @@ Partial Public Class valreno
             valreno_win.SetWindowPlacementmenu(Val(lvwin.FocusedItem.SubItems(1).Text), Clwin.enumplacement.SW_NORMAL)
 
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -142,7 +140,7 @@ Partial Public Class valreno
             valreno_win.SetWindowPlacementmenu(Val(lvwin.FocusedItem.SubItems(1).Text), Clwin.enumplacement.SW_MAX)
 
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -152,7 +150,7 @@ Partial Public Class valreno
             valreno_win.SetWindowPlacementmenu(Val(lvwin.FocusedItem.SubItems(1).Text), Clwin.enumplacement.SW_HIDE)
 
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -162,7 +160,7 @@ Partial Public Class valreno
             valreno_win.SetWindowPlacementmenu(Val(lvwin.FocusedItem.SubItems(1).Text), Clwin.enumplacement.SW_SHOW)
 
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -182,7 +180,7 @@ Partial Public Class valreno
             End If
 
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -198,7 +196,7 @@ Partial Public Class valreno
 
             lvwin.FocusedItem.Remove()
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -338,7 +336,7 @@ Partial Public Class valreno
             ' example, head HKEY_CURRENT_USER with path Software\X gives
             ' "HKEY_CURRENT_USER\Software\X".
             Dim t_reg As clProject.type_reg = valreno_pro.formtexttoregtype(lv_autorun.FocusedItem.Tag)
-            Dim strHxkey As String = t_reg.head.ToString + "\" + t_reg.path.ToString
+            Dim strHxkey As String = t_reg.head.ToString + "\" + t_reg.path
 
             SFD.Filter = "*.reg|*.reg"
             SFD.RestoreDirectory = False
@@ -379,7 +377,7 @@ Partial Public Class valreno
             ' Without a focused row, FocusedItem is Nothing and the empty Catch ends the handler
             ' silently.
             t_reg = valreno_pro.formtexttoregtype(lv_autorun.FocusedItem.Tag)
-            strHxkey = t_reg.head.ToString + "\" + t_reg.path.ToString
+            strHxkey = t_reg.head.ToString + "\" + t_reg.path
             valreno_pro.showregpath(strHxkey)
         Catch ex As Exception
 
@@ -394,11 +392,9 @@ Partial Public Class valreno
             If OFD.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                 Exit Sub
             End If
-            Dim strRegKey As String
-            strRegKey = OFD.FileName
 
             ' The chosen .reg file is handed over as is, and a Cancel exits before this point.
-            valreno_pro.regImports(strRegKey)
+            valreno_pro.regImports(OFD.FileName)
         Catch ex As Exception
 
         End Try
@@ -412,7 +408,7 @@ Partial Public Class valreno
         Dim savename As String
         Try
             t_reg = valreno_pro.formtexttoregtype(lv_autorun.FocusedItem.Tag)
-            strHxkey = t_reg.head.ToString + "\" + t_reg.path.ToString
+            strHxkey = t_reg.head.ToString + "\" + t_reg.path
             ' The row's text is offered as the default name.
             savename = InputBox("请输入要保存的名字", , lv_autorun.FocusedItem.Text)
             ' InputBox returns an empty string on Cancel too, so cancelling shows the same message
@@ -436,9 +432,8 @@ Partial Public Class valreno
             SFD.Filter = "*.text|*.text|*.txt|*.txt"
 
             If SFD.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
-            Dim strSFD As String = SFD.FileName
             ' The whole autorun list is written to the chosen file.
-            valreno_pro.savetextfile(lv_autorun, strSFD)
+            valreno_pro.savetextfile(lv_autorun, SFD.FileName)
 
         Catch ex As Exception
 
@@ -451,7 +446,7 @@ Partial Public Class valreno
         Try
             ' Rows named Userinit or pointing at explorer.exe are never deleted or restored from
             ' here, and keep their tick. Both sides are lowercased, so the match ignores case.
-            If lv_autorun.Items(e.Index).Text.ToLower = "Userinit".ToLower Or lv_autorun.Items(e.Index).SubItems(1).Text.ToLower = "explorer.exe" Then
+            If lv_autorun.Items(e.Index).Text.ToLower = "userinit" Or lv_autorun.Items(e.Index).SubItems(1).Text.ToLower = "explorer.exe" Then
                 e.NewValue = e.CurrentValue
                 Exit Sub
             End If
@@ -505,7 +500,7 @@ Partial Public Class valreno
 
         Try
             t_reg = valreno_pro.formtexttoregtype(lv_autorun.FocusedItem.Tag)
-            strHxkey = t_reg.head.ToString + "\" + t_reg.path.ToString
+            strHxkey = t_reg.head.ToString + "\" + t_reg.path
             valreno_pro.showregpath(strHxkey)
         Catch ex As Exception
 
@@ -519,7 +514,7 @@ Partial Public Class valreno
             valreno_pro.filepage(lv_autorun.FocusedItem.SubItems(1).Text)
         Catch ex As Exception
             ' This is the only file-page handler that shows the error message.
-            MsgBox(ex.Message.ToString + vbCrLf)
+            MsgBox(ex.Message + vbCrLf)
         End Try
     End Sub
 
@@ -531,10 +526,8 @@ Partial Public Class valreno
             If OFD.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                 Exit Sub
             End If
-            Dim strRegKey As String
-            strRegKey = OFD.FileName
 
-            valreno_pro.regImports(strRegKey)
+            valreno_pro.regImports(OFD.FileName)
         Catch ex As Exception
 
         End Try
@@ -546,7 +539,7 @@ Partial Public Class valreno
 
         Try
             Dim t_reg As clProject.type_reg = valreno_pro.formtexttoregtype(lv_autorun.FocusedItem.Tag)
-            Dim strHxkey As String = t_reg.head.ToString + "\" + t_reg.path.ToString
+            Dim strHxkey As String = t_reg.head.ToString + "\" + t_reg.path
 
             SFD.Filter = "*.reg|*.reg"
             SFD.RestoreDirectory = False
@@ -570,7 +563,7 @@ Partial Public Class valreno
         Dim savename As String
         Try
             t_reg = valreno_pro.formtexttoregtype(lv_autorun.FocusedItem.Tag)
-            strHxkey = t_reg.head.ToString + "\" + t_reg.path.ToString
+            strHxkey = t_reg.head.ToString + "\" + t_reg.path
             savename = InputBox("请输入要保存的名字", , lv_autorun.FocusedItem.Text)
             If savename <> "" Then
                 valreno_pro.saveFavorites(savename, strHxkey)
@@ -581,7 +574,7 @@ Partial Public Class valreno
 
         Catch ex As Exception
             ' Unlike the toolbar bookmark handler, this one shows the error message.
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -591,8 +584,7 @@ Partial Public Class valreno
             SFD.Filter = "*.text|*.text|*.txt|*.txt"
 
             If SFD.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
-            Dim strSFD As String = SFD.FileName
-            valreno_pro.savetextfile(lv_autorun, strSFD)
+            valreno_pro.savetextfile(lv_autorun, SFD.FileName)
 
         Catch ex As Exception
 
@@ -700,9 +692,7 @@ Partial Public Class valreno
             ' Each thread is suspended one by one. A thread that fails is skipped and the loop
             ' goes on with the rest.
             For Each thec In currentProc.Threads
-                If Not valreno_pro.Thread_Suspend(thec.Id) Then
-
-                Else
+                If valreno_pro.Thread_Suspend(thec.Id) Then
                     ' The row turns Wheat as soon as any one thread is suspended, even if others
                     ' failed.
                     lvproc.FocusedItem.BackColor = Color.Wheat
