@@ -81,9 +81,9 @@ Public Class Clservers
 
     Private Function starttext(ByVal start As String) As String
         Select Case start
-            Case "2" : Return "自动"
-            Case "3" : Return "手动"
-            Case "4" : Return "禁用"
+            Case CStr(sm.smauto) : Return "自动"
+            Case CStr(sm.smbyhand) : Return "手动"
+            Case CStr(sm.smfalse) : Return "禁用"
             Case Else : Return "系统"
         End Select
     End Function

@@ -3,11 +3,10 @@ Public Class form_hidewindow
     Private hw As New clHideWindow '隐藏的类
     Public hwnd As Integer '需要隐藏和显示窗体的句柄，窗体隐藏时不能获取，所以先让对象先获取
     ''' <summary>
-    ''' 36 and 35 are the Win32 virtual-key codes for Home and End, matching the starting texts of
-    ''' ks and kh.
+    ''' Home and End match the starting texts of ks and kh.
     ''' </summary>
-    Private KeyShow As Integer = 36
-    Private KeyHide As Integer = 35
+    Private KeyShow As Integer = Keys.Home
+    Private KeyHide As Integer = Keys.End
 
     Private ALTSHOW As Boolean = False
     Private CTRLSHOW As Boolean = False
@@ -15,9 +14,9 @@ Public Class form_hidewindow
     Private CTRLHIDE As Boolean = False
 
     Protected Overrides Sub WndProc(ByRef m As Message)
-        ' &H312 is WM_HOTKEY. WParam holds the id of the hotkey that fired, and this form gets it
-        ' because ReSetHotKey is given Me.Handle.
-        If (m.Msg = &H312) Then
+        ' WParam holds the id of the hotkey that fired, and this form gets it because ReSetHotKey
+        ' is given Me.Handle.
+        If (m.Msg = clHideWindow.WM_HOTKEY) Then
             Select Case m.WParam
                 Case sw.m_HotKeyID
                     showwindow(hwnd)
@@ -55,8 +54,8 @@ Public Class form_hidewindow
     '默认按钮
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Defaults mirror the field initialisers: Home shows, End hides, no modifier.
-        KeyShow = 36
-        KeyHide = 35
+        KeyShow = Keys.Home
+        KeyHide = Keys.End
         ALTSHOW = False
         CTRLSHOW = False
         ALTHIDE = False
@@ -177,84 +176,83 @@ Public Class form_hidewindow
  
     '获取热键是什么
     Private Sub getkeyhide()
-        ' The combo accepts typed text, so anything not in the list falls back to End (35). The
-        ' codes are Win32 virtual keys: Page Up 33, Page Down 34, F1 112 up to F12 123.
+        ' The combo accepts typed text, so anything not in the list falls back to End.
         Select Case kh.Text
             Case "Home"
-                KeyHide = 36
+                KeyHide = Keys.Home
             Case "End"
-                KeyHide = 35
+                KeyHide = Keys.End
             Case "Page Up"
-                KeyHide = 33
+                KeyHide = Keys.PageUp
             Case "Page Down"
-                KeyHide = 34
+                KeyHide = Keys.PageDown
             Case "F1"
-                KeyHide = 112
+                KeyHide = Keys.F1
             Case "F2"
-                KeyHide = 113
+                KeyHide = Keys.F2
             Case "F3"
-                KeyHide = 114
+                KeyHide = Keys.F3
             Case "F4"
-                KeyHide = 115
+                KeyHide = Keys.F4
             Case "F5"
-                KeyHide = 116
+                KeyHide = Keys.F5
             Case "F6"
-                KeyHide = 117
+                KeyHide = Keys.F6
             Case "F7"
-                KeyHide = 118
+                KeyHide = Keys.F7
             Case "F8"
-                KeyHide = 119
+                KeyHide = Keys.F8
             Case "F9"
-                KeyHide = 120
+                KeyHide = Keys.F9
             Case "F10"
-                KeyHide = 121
+                KeyHide = Keys.F10
             Case "F11"
-                KeyHide = 122
+                KeyHide = Keys.F11
             Case "F12"
-                KeyHide = 123
+                KeyHide = Keys.F12
             Case Else
-                KeyHide = 35
+                KeyHide = Keys.End
 
         End Select
     End Sub
 
     Private Sub getkeyshow()
-        ' Same mapping as getkeyshow's twin, but unknown text falls back to Home (36).
+        ' Same mapping as getkeyhide, but unknown text falls back to Home.
         Select Case ks.Text
             Case "Home"
-                KeyShow = 36
+                KeyShow = Keys.Home
             Case "End"
-                KeyShow = 35
+                KeyShow = Keys.End
             Case "Page Up"
-                KeyShow = 33
+                KeyShow = Keys.PageUp
             Case "Page Down"
-                KeyShow = 34
+                KeyShow = Keys.PageDown
             Case "F1"
-                KeyShow = 112
+                KeyShow = Keys.F1
             Case "F2"
-                KeyShow = 113
+                KeyShow = Keys.F2
             Case "F3"
-                KeyShow = 114
+                KeyShow = Keys.F3
             Case "F4"
-                KeyShow = 115
+                KeyShow = Keys.F4
             Case "F5"
-                KeyShow = 116
+                KeyShow = Keys.F5
             Case "F6"
-                KeyShow = 117
+                KeyShow = Keys.F6
             Case "F7"
-                KeyShow = 118
+                KeyShow = Keys.F7
             Case "F8"
-                KeyShow = 119
+                KeyShow = Keys.F8
             Case "F9"
-                KeyShow = 120
+                KeyShow = Keys.F9
             Case "F10"
-                KeyShow = 121
+                KeyShow = Keys.F10
             Case "F11"
-                KeyShow = 122
+                KeyShow = Keys.F11
             Case "F12"
-                KeyShow = 123
+                KeyShow = Keys.F12
             Case Else
-                KeyShow = 36
+                KeyShow = Keys.Home
 
         End Select
     End Sub
