@@ -280,18 +280,18 @@ Public Class clProcess
     Public Function Thread_Suspend(ByVal T_ID As Int32) As Boolean
 
         Try
-            Dim R As Int32
-            Dim C As Int32
+            Dim hThread As Int32
+            Dim count As Int32
             ' Only the suspend/resume right is requested, which is all SuspendThread needs.
             ' OpenThread returns 0 when the thread no longer exists or access is denied.
-            R = OpenThread(THREAD_SUSPEND_RESUME, False, T_ID)
-            If R = 0 Then Return False
-            C = SuspendThread(R)
+            hThread = OpenThread(THREAD_SUSPEND_RESUME, False, T_ID)
+            If hThread = 0 Then Return False
+            count = SuspendThread(hThread)
             ' SuspendThread and ResumeThread return -1 on failure and the previous suspend count
             ' otherwise; the hex literal &HFFFFFFFF is Integer -1 here, so the test matches.
             ' Suspends stack: a thread suspended twice needs two resumes before it runs again.
-            If C = &HFFFFFFFF Then CloseHandle(R) : Return False
-            If Not CloseHandle(R) Then Return False
+            If count = &HFFFFFFFF Then CloseHandle(hThread) : Return False
+            If Not CloseHandle(hThread) Then Return False
             Return True
         Catch ex As Exception
             Return False
@@ -301,13 +301,13 @@ Public Class clProcess
     Public Function Thread_Resume(ByRef T_ID As Int32) As Boolean
 
         Try
-            Dim R As Int32
-            Dim C As Int32
-            R = OpenThread(THREAD_SUSPEND_RESUME, False, T_ID)
-            If R = 0 Then Return False
-            C = ResumeThread(R)
-            If C = &HFFFFFFFF Then CloseHandle(R) : Return False
-            If Not CloseHandle(R) Then Return False
+            Dim hThread As Int32
+            Dim count As Int32
+            hThread = OpenThread(THREAD_SUSPEND_RESUME, False, T_ID)
+            If hThread = 0 Then Return False
+            count = ResumeThread(hThread)
+            If count = &HFFFFFFFF Then CloseHandle(hThread) : Return False
+            If Not CloseHandle(hThread) Then Return False
             Return True
         Catch ex As Exception
             Return False

@@ -605,13 +605,13 @@ Partial Public Class valreno
 #Region "显示进程信息"
 
     Private Sub ToolStripButton15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton15.Click
-        Dim valreno_pro As New clProcess
+        Dim valreno_proc As New clProcess
         Try
             ' This marks that lvproc now holds processes, so the thread and module views read the
             ' PID from column 1.
             ifproc = True
-            valreno_pro.pListView = lvproc
-            valreno_pro.List_process()
+            valreno_proc.pListView = lvproc
+            valreno_proc.List_process()
         Catch ex As Exception
 
         End Try
@@ -619,7 +619,7 @@ Partial Public Class valreno
     End Sub
 
     Private Sub ToolStripButton16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton16.Click
-        Dim valreno_pro As New clProcess
+        Dim valreno_proc As New clProcess
         Try
             ' ifproc is True only right after the process list was loaded, so the PID is read from
             ' the focused row only then. After threads or modules are shown, proid keeps the PID
@@ -631,8 +631,8 @@ Partial Public Class valreno
             End If
             ' The flag is cleared because lvproc is about to be filled with threads.
             ifproc = False
-            valreno_pro.tListView = lvproc
-            valreno_pro.list_thread(proid)
+            valreno_proc.tListView = lvproc
+            valreno_proc.list_thread(proid)
         Catch ex As Exception
 
         End Try
@@ -640,15 +640,15 @@ Partial Public Class valreno
     End Sub
 
     Private Sub ToolStripButton17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton17.Click
-        Dim valreno_pro As New clProcess
+        Dim valreno_proc As New clProcess
         Try
             If ifproc Then
                 proid = Val(lvproc.FocusedItem.SubItems(1).Text)
             End If
             ' The flag is cleared because lvproc is about to be filled with modules.
             ifproc = False
-            valreno_pro.mListView = lvproc
-            valreno_pro.list_module(proid)
+            valreno_proc.mListView = lvproc
+            valreno_proc.list_module(proid)
         Catch ex As Exception
 
         End Try
@@ -682,7 +682,7 @@ Partial Public Class valreno
     ''' </summary>
     Private Sub ToolStripMenuItem56_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem56.Click, ToolStripMenuItem61.Click
 
-        Dim valreno_pro As New clProcess
+        Dim valreno_proc As New clProcess
         Try
 
             System.Diagnostics.Process.EnterDebugMode()
@@ -692,7 +692,7 @@ Partial Public Class valreno
             ' Each thread is suspended one by one. A thread that fails is skipped and the loop
             ' goes on with the rest.
             For Each thec In currentProc.Threads
-                If valreno_pro.Thread_Suspend(thec.Id) Then
+                If valreno_proc.Thread_Suspend(thec.Id) Then
                     ' The row turns Wheat as soon as any one thread is suspended, even if others
                     ' failed.
                     lvproc.FocusedItem.BackColor = Color.Wheat
