@@ -39,15 +39,13 @@ Public Class form_servers_byfile
             ' leaves the current entries in place.
             FileOpen(i, fs, OpenMode.Input)
             Dim x As String = ""
-            Dim xi As Integer
             lv.Items.Clear()
             Do While Not EOF(i)
                 ' Input reads comma-delimited fields, so one line holding "a,b" gives two entries.
                 Input(i, x)
-                xi = Len(x)
                 ' The length is checked before trimming: "a" (length 1) is skipped, while " a"
                 ' (length 2) is added as "a".
-                If xi > 1 Then
+                If Len(x) > 1 Then
                     lv.Items.Add(x.Trim)
                 End If
             Loop
